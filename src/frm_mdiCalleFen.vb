@@ -195,7 +195,7 @@ Partial Public Class frm_mdiCalleFen
             For Each strDatei In My.Computer.FileSystem.GetFiles(output, FileIO.SearchOption.SearchAllSubDirectories, "*.*")
                 ' Files are deleted permanently, not moved to the recycle bin, and a dialog
                 ' appears only when a deletion fails.
-                My.Computer.FileSystem.DeleteFile(strDatei, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(strDatei, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
             Next
             MsgBox("Cache erfolgreich geleert!", , "Aktion erfolgreich")
         End If

@@ -15,14 +15,14 @@ Public Class mldg_restore
         Dim FileCounter As Long
         For FileCounter = 0 To Files.Length - 1
             If OverWrite Then
-                ' The target name is the text after the last backslash, e.g.
+                ' The target name is taken with Path.GetFileName, e.g.
                 ' "C:\Bak\Single\m1.mis" gives "m1.mis". It is deleted first because File.Copy
                 ' without an overwrite flag throws if the target exists.
-                If File.Exists((NewPath & "\" & Files(FileCounter).ToString.Split("\")(Files(FileCounter).ToString.Split("\").Length - 1))) Then
-                    File.Delete((NewPath & "\" & Files(FileCounter).ToString.Split("\")(Files(FileCounter).ToString.Split("\").Length - 1)))
+                If File.Exists((NewPath & "\" & System.IO.Path.GetFileName(Files(FileCounter)))) Then
+                    File.Delete((NewPath & "\" & System.IO.Path.GetFileName(Files(FileCounter))))
                 End If
             End If
-            File.Copy(Files(FileCounter), (NewPath & "\" & Files(FileCounter).ToString.Split("\")(Files(FileCounter).ToString.Split("\").Length - 1)))
+            File.Copy(Files(FileCounter), (NewPath & "\" & System.IO.Path.GetFileName(Files(FileCounter))))
         Next
         Dim DirCounter, Counter As Long
         For DirCounter = 0 To Dirs.Length - 1
@@ -30,7 +30,7 @@ Public Class mldg_restore
             ' into itself again.
             If Dirs(DirCounter) = NewPath Then
             Else
-                Call CopyFolderRestore(Dirs(DirCounter), (NewPath & "\" & Dirs(DirCounter).ToString.Split("\")(Dirs(DirCounter).ToString.Split("\").Length - 1)))
+                Call CopyFolderRestore(Dirs(DirCounter), (NewPath & "\" & System.IO.Path.GetFileName(Dirs(DirCounter))))
             End If
             Counter += 1
             ' Counter is local to each call, so the bar shows the position among the current
@@ -44,7 +44,7 @@ Public Class mldg_restore
         On Error Resume Next
         Dim BackupPath, Pfad, COOPPath, GangbangPath, CampaignPath, SinglePath As String
         Dim Cur As Cursor = Me.Cursor
-        Dim MPath As String = My.Application.Info.DirectoryPath & "\PropSyrino.ini"
+        Dim MPath As String = My.Application.Info.DirectoryPath & "\CalleFen.ini"
         Dim Ini As New SyrinoINI(MPath)
         Pfad = Ini.WertLesen("Directories", "Missions-Path", String.Empty, 1024)
         COOPPath = Ini.WertLesen("Directories", "COOP-Path", String.Empty, 1024)

@@ -15,22 +15,21 @@ Public Class mldg_siko
         Dim CountFiles As Long
         For FileCount = 0 To files.Length - 1
             If OverWrite Then
-                ' The file name is the part after the last backslash, e.g. "C:\M\a.mis" gives
-                ' "a.mis".
-                If System.IO.File.Exists(NewPath & "\" & files(FileCount).ToString.Split("\")(files(FileCount).ToString.Split("\").Length - 1)) Then
-                    System.IO.File.Delete(NewPath & "\" & files(FileCount).ToString.Split("\")(files(FileCount).ToString.Split("\").Length - 1))
+                ' The file name is taken with Path.GetFileName, e.g. "C:\M\a.mis" gives "a.mis".
+                If System.IO.File.Exists(NewPath & "\" & System.IO.Path.GetFileName(files(FileCount))) Then
+                    System.IO.File.Delete(NewPath & "\" & System.IO.Path.GetFileName(files(FileCount)))
                 End If
             End If
             ' File.Copy is called without its overwrite flag and throws if the target file exists,
             ' so with OverWrite False an existing file raises an error.
-            System.IO.File.Copy(files(FileCount), NewPath & "\" & files(FileCount).ToString.Split("\")(files(FileCount).ToString.Split("\").Length - 1))
+            System.IO.File.Copy(files(FileCount), NewPath & "\" & System.IO.Path.GetFileName(files(FileCount)))
         Next
         Dim FolderCount As Long
         For FolderCount = 0 To folders.Length - 1
             ' The comparison is an exact string match, so the target is only skipped when it is
             ' spelled exactly as GetDirectories returns it.
             If folders(FolderCount) <> NewPath Then '1. verhindern, dass unterverzeichnis des neuen pfades ebenfalls in die rekursion gerät und somit ebenfalls kopiert wird 
-                CopyFolderSiko(folders(FolderCount), NewPath & "\" & folders(FolderCount).ToString.Split("\")(folders(FolderCount).ToString.Split("\").Length - 1), True)
+                CopyFolderSiko(folders(FolderCount), NewPath & "\" & System.IO.Path.GetFileName(folders(FolderCount)), True)
             End If
             CountFiles = CountFiles + 1
             ' Each recursive call has its own CountFiles starting at 0. The bar therefore shows
@@ -51,7 +50,7 @@ Public Class mldg_siko
 
         ' vorheriger cursor wird gespeichert
 
-        Dim INIFile = My.Application.Info.DirectoryPath & "\PropSyrino.ini"
+        Dim INIFile = My.Application.Info.DirectoryPath & "\CalleFen.ini"
         Dim NewSet As New SyrinoINI(INIFile)
 
         Dim MissionsPath = NewSet.WertLesen("Directories", "Missions-Path", "", 1024)
@@ -75,7 +74,7 @@ Public Class mldg_siko
             ' Only files are deleted, and permanently, without the recycle bin. Subfolders stay
             ' behind empty.
             For Each pleasedie As String In My.Computer.FileSystem.GetFiles(BackupLocieren, FileIO.SearchOption.SearchAllSubDirectories, "*.*")
-                My.Computer.FileSystem.DeleteFile(pleasedie, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(pleasedie, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
 
             Next
             ' The folder is created in case it did not exist yet.
@@ -85,7 +84,7 @@ Public Class mldg_siko
 
         If radio_coop.Checked = True Then
             For Each pleasedie As String In My.Computer.FileSystem.GetFiles(BackupLocieren & "\Net\COOP", FileIO.SearchOption.SearchAllSubDirectories, "*.*")
-                My.Computer.FileSystem.DeleteFile(pleasedie, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(pleasedie, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
             Next
 
             My.Computer.FileSystem.CreateDirectory(BackupLocieren & "\Net\COOP")
@@ -99,7 +98,7 @@ Public Class mldg_siko
 
         If radio_campaign.Checked = True Then
             For Each pleasedie As String In My.Computer.FileSystem.GetFiles(BackupLocieren & "\Campaign", FileIO.SearchOption.SearchAllSubDirectories, "*.*")
-                My.Computer.FileSystem.DeleteFile(pleasedie, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(pleasedie, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
             Next
 
             My.Computer.FileSystem.CreateDirectory(BackupLocieren & "\Campaign")
@@ -112,7 +111,7 @@ Public Class mldg_siko
 
         If radio_dog.Checked = True Then
             For Each pleasedie As String In My.Computer.FileSystem.GetFiles(BackupLocieren & "\Net\Dogfight", FileIO.SearchOption.SearchAllSubDirectories, "*.*")
-                My.Computer.FileSystem.DeleteFile(pleasedie, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(pleasedie, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
 
             Next
             My.Computer.FileSystem.CreateDirectory(BackupLocieren & "\Net\Dogfight")
@@ -123,7 +122,7 @@ Public Class mldg_siko
 
         If radio_single.Checked = True Then
             For Each pleasedie As String In My.Computer.FileSystem.GetFiles(BackupLocieren & "\Single", FileIO.SearchOption.SearchAllSubDirectories, "*.*")
-                My.Computer.FileSystem.DeleteFile(pleasedie, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                My.Computer.FileSystem.DeleteFile(pleasedie, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
             Next
             My.Computer.FileSystem.CreateDirectory(BackupLocieren & "\Single")
             alteropath = BackupSingle
