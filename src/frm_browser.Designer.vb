@@ -379,7 +379,7 @@ Partial Class frm_browser
         Me.Button28.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button28.Location = New System.Drawing.Point(1166, 81)
         Me.Button28.Name = "Button28"
-        Me.Button28.Size = New System.Drawing.Size(120, 23)
+        Me.Button28.Size = New System.Drawing.Size(120, 25)
         Me.Button28.TabIndex = 46
         Me.Button28.Text = "Button28"
         Me.Button28.UseVisualStyleBackColor = True
