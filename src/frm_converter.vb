@@ -67,8 +67,6 @@ Public Class frm_converter
         Dim Tabulator_Neu As String = "     "
         Dim Def_End As String = vbCrLf
         Dim Def_Ende As String = Def_End & Def_End
-        ' Marks the output as unsaved so closing asks to save it.
-        txt_cod.Modified = True
         Dateiname_bereinigt = il2_open.FileName.Replace(".properties", "")
         Dateiname_bereinigt = Dateiname_bereinigt.Replace("_", " ")
         ' The first line of the file minus its "Name " prefix, e.g. "Name Bombing Run" gives
@@ -84,9 +82,10 @@ Public Class frm_converter
         il2_temp = il2_temp.Replace(">" & new_Line_Alt & Info_IL2_Army_End, Info_IL2_Army_End)
         il2_temp = il2_temp.Replace(new_Line_Alt, new_Line_Neu)
         ' Removing the end tag together with its line break first keeps an empty line from
-        ' remaining where the tag stood.
+        ' remaining where the tag stood. A tag with the next one right behind it, as the editor
+        ' writes "</ARMY><ARMY RED>", becomes a line break so that block starts its own line.
         il2_temp = il2_temp.Replace(Info_IL2_Army_End & vbCrLf, "")
-        il2_temp = il2_temp.Replace(Info_IL2_Army_End, "")
+        il2_temp = il2_temp.Replace(Info_IL2_Army_End, Def_End)
 
         ' "Name " is replaced before "Short " and "Description ", because the inserted blocks only
         ' contain "<Name>" and "<Description>", which these patterns do not match.
@@ -125,6 +124,8 @@ Public Class frm_converter
 
         txt_cod.Clear()
         txt_cod.Text = il2_temp
+        ' Marks the output as unsaved so closing asks to save it; set after Text, which clears it.
+        txt_cod.Modified = True
     End Sub
     Private Sub btn_cod_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_cod_save.Click
         ' "All languages" gives no suffix; any other state falls through to "_ru".
