@@ -148,4 +148,26 @@ Public Class BrowserTests
             Zuruecksetzen(alt)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Einstellungen_BleibenNachDemSpeichernBeimBeendenErhalten()
+        Dim alt = Einstellungen.aaa_btn
+        Try
+            ' A first start: no settings file yet (Mono keeps it in its provider's userLocalPath), every
+            ' setting at its default.
+            Dim provider = GetType(System.Configuration.ApplicationSettingsBase).Assembly.GetType("System.Configuration.CustomizableFileSettingsProvider")
+            File.Delete(Path.Combine(provider.GetField("userLocalPath", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), "user.config"))
+            Einstellungen.Reload()
+            Einstellungen.aaa_btn = "Neue Beschriftung"
+            ' What My.Application's shutdown does with SaveMySettingsOnExit; Reload reads the file back.
+            Einstellungen.Save()
+            Einstellungen.Reload()
+            Assert.Equal("Neue Beschriftung", Einstellungen.aaa_btn)
+            Assert.Equal("(c)2014 Max Mustermann -ALLE RECHTE VORBEHALTEN-", Einstellungen.Copyright)
+            Assert.Equal("http://il2.example/downloads/CalleFen/version.txt", Einstellungen.update)
+        Finally
+            Einstellungen.aaa_btn = alt
+            Einstellungen.Save()
+        End Try
+    End Sub
 End Class
