@@ -11,7 +11,7 @@ Partial Public Class frm_confini
             ' With no path given, the target file path comes from the Files/Confini entry of
             ' CalleFen.ini in the application folder, read through WertLesen with an empty
             ' default.
-            Dim Conf_Pfad = My.Application.Info.DirectoryPath & "\PropSyrino.ini"
+            Dim Conf_Pfad = My.Application.Info.DirectoryPath & "\CalleFen.ini"
             Dim inidatei_pr As SyrinoINI = New SyrinoINI(Conf_Pfad)
 
             Conf_Name = inidatei_pr.WertLesen("Files", "Confini", "", 1024)
@@ -41,7 +41,7 @@ Partial Public Class frm_confini
         console & Absatz & txt_console.Text & Absatz & _
         sound & Absatz & txt_sound.Text & Absatz & _
         Absatz & rts & Absatz & txt_rts.Text & Absatz & _
-        rtsmouse & txt_rtsmouse.Text & Absatz & _
+        rtsmouse & Absatz & txt_rtsmouse.Text & Absatz & _
         rtsjoystick & Absatz & txt_rtsjoystick.Text & Absatz & _
         renderdirectx & Absatz & txt_renderdirectx.Text & Absatz & _
         renderopengl & Absatz & txt_renderopengl.Text & Absatz & _
