@@ -8,7 +8,7 @@ Public Class mldg_update
 
     Private Sub btn_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ok.Click
         ' Zuerst einen EInstallpfad für das Update abfragen
-        Dim my_path As String = My.Application.Info.DirectoryPath + "\PropSyrino.ini"
+        Dim my_path As String = My.Application.Info.DirectoryPath + "\CalleFen.ini"
         Dim ini_datei As SyrinoINI = New SyrinoINI(my_path)
         Dim folder_dialog As FolderBrowserDialog = New FolderBrowserDialog()
         Dim u_path As String = ini_datei.WertLesen("Directories", "Update-Path", "", 1024)
@@ -63,7 +63,7 @@ Public Class mldg_update
     ''' <remarks></remarks>
     Private Sub httpclient_DownloadFileCompleted(sender As Object, e As AsyncCompletedEventArgs) Handles httpclient.DownloadFileCompleted
         ' Hier nun die Info ausgeben, dass Downloa erfolgreich war und das Update installiert werden kann.
-        Dim my_path As String = My.Application.Info.DirectoryPath + "\PropSyrino.ini"
+        Dim my_path As String = My.Application.Info.DirectoryPath + "\CalleFen.ini"
         Dim ini_datei As SyrinoINI = New SyrinoINI(my_path)
         Dim u_path As String = ini_datei.WertLesen("Directories", "Update-Path", "", 1024)
         MsgBox("Das Update wurde im voreingestellten Verzeichnis" + _

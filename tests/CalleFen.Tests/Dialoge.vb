@@ -55,6 +55,16 @@ Public Class Dialogwaechter
                End Sub
     End Function
 
+    ''' <summary>Chooses a folder in Mono's folder dialog (through the dialog its tree belongs to) and presses OK.</summary>
+    Public Shared Function Ordner(pfad As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim baum = Alle(f).OfType(Of TreeView).First()
+                   Dim dlg As FolderBrowserDialog = baum.GetType().GetField("parentDialog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(baum)
+                   dlg.SelectedPath = pfad
+                   Alle(f).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+               End Sub
+    End Function
+
     Private Shared Function Alle(c As Control) As List(Of Control)
         Dim l As New List(Of Control)
         For Each k As Control In c.Controls
