@@ -72,7 +72,7 @@ Public Class UpdateTests
     <Fact>
     Public Sub UpdatePruefen_NeuereVersion_BietetDenDownloadAn()
         Dateien("version.txt") = Text.Encoding.ASCII.GetBytes("1.0.1.12" & vbCrLf)
-        Using w As New Dialogwaechter()
+        Using w As New Dialogwaechter(Dialogwaechter.Ergebnis(DialogResult.OK))
             Dim offen = Pruefen(Starten() & "version.txt")
             Assert.IsType(Of CalleFen.mldg_update)(offen)
             Assert.Empty(w.Gesehen)
@@ -83,7 +83,7 @@ Public Class UpdateTests
     Public Sub UpdatePruefen_GleicheVersionOderUnerreichbar()
         Dateien("version.txt") = Text.Encoding.ASCII.GetBytes(CalleFen.My.Settings.VersionNR)
         Dim adresse = Starten()
-        Using w As New Dialogwaechter()
+        Using w As New Dialogwaechter(Dialogwaechter.Ergebnis(DialogResult.OK))
             Assert.IsType(Of CalleFen.mldg_noupdate)(Pruefen(adresse & "version.txt"))
             Assert.Empty(w.Gesehen)
         End Using
