@@ -13,6 +13,7 @@ Public Class UpdateTests
     Private ReadOnly Ini As String = Path.Combine(Ordner, "CalleFen.ini")
     Private ReadOnly AltUpdate As String = CalleFen.My.Settings.update
     Private ReadOnly AltUpdateFile As String = CalleFen.My.Settings.update_file
+    Private ReadOnly AltVersion As String = CalleFen.My.Settings.VersionNR
     Private ReadOnly Dateien As New Dictionary(Of String, Byte())
     Private Server As HttpListener
 
@@ -58,6 +59,7 @@ Public Class UpdateTests
     ''' <summary>Runs the check as the main window's menu starts it; returns the dialog left open, if any.</summary>
     Private Function Pruefen(adresse As String) As Form
         CalleFen.My.Settings.update = adresse
+        CalleFen.My.Settings.VersionNR = "1.0.1.11"
         Dim haupt As New CalleFen.frm_mdiCalleFen
         haupt.Show()
         Dim pruefung = CalleFen.My.MyProject.Forms.frm_update
@@ -81,7 +83,7 @@ Public Class UpdateTests
 
     <Fact>
     Public Sub UpdatePruefen_GleicheVersionOderUnerreichbar()
-        Dateien("version.txt") = Text.Encoding.ASCII.GetBytes(CalleFen.My.Settings.VersionNR)
+        Dateien("version.txt") = Text.Encoding.ASCII.GetBytes("1.0.1.11")
         Dim adresse = Starten()
         Using w As New Dialogwaechter(Dialogwaechter.Ergebnis(DialogResult.OK))
             Assert.IsType(Of CalleFen.mldg_noupdate)(Pruefen(adresse & "version.txt"))
@@ -161,6 +163,7 @@ Public Class UpdateTests
         If Server IsNot Nothing Then Server.Close()
         CalleFen.My.Settings.update = AltUpdate
         CalleFen.My.Settings.update_file = AltUpdateFile
+        CalleFen.My.Settings.VersionNR = AltVersion
         File.Delete(Ini)
     End Sub
 End Class
