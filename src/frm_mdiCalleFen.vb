@@ -117,8 +117,9 @@ Partial Public Class frm_mdiCalleFen
 
 
     Private Sub mnu_inhalt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_inhalt.Click, strip_help.Click
-        ' The help file is resolved against the application folder, not the current directory.
-        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\" & Help)
+        ' The help file is resolved against the application folder, not the current directory, and
+        ' shown by the help viewer (under Mono the one named by MONO_HELP_VIEWER).
+        System.Windows.Forms.Help.ShowHelp(Me, My.Application.Info.DirectoryPath & "\" & Help)
     End Sub
 
     Private Sub mnu_ueber_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_ueber.Click

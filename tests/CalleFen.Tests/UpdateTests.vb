@@ -146,16 +146,27 @@ Public Class UpdateTests
     Public Sub Hilfe_OeffnetCalleFenChmAusDemProgrammordner()
         Dim datei = Path.Combine(Ordner, "CalleFen.chm")
         Assert.Equal("ITSF", Text.Encoding.ASCII.GetString(File.ReadAllBytes(datei), 0, 4))
+        ' A help viewer that only notes the file it is given (Mono runs MONO_HELP_VIEWER).
+        Dim betrachter = Path.Combine(Path.GetTempPath(), "cf_hilfe_" & Guid.NewGuid().ToString("N"))
+        File.WriteAllText(betrachter, "#!/bin/sh" & vbLf & "echo ""$1"" > """ & betrachter & ".txt""" & vbLf)
+        Process.Start("chmod", "+x " & betrachter).WaitForExit()
+        Dim alt = Environment.GetEnvironmentVariable("MONO_HELP_VIEWER")
+        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", betrachter)
         Dim haupt As New CalleFen.frm_mdiCalleFen
-        haupt.Show()
         Try
+            haupt.Show()
             haupt.mnu_inhalt.PerformClick()
-        Catch ex As Win32Exception
-            ' Mono 6.8 tries to run the document itself and never reaches xdg-open: the present,
-            ' non-executable file gives "access denied" (5), only a missing one "not found" (2).
-            Assert.NotEqual(2, ex.NativeErrorCode)
+            Dim bis = Now.AddSeconds(10)
+            While Not File.Exists(betrachter & ".txt") AndAlso Now < bis
+                Thread.Sleep(50)
+            End While
+            Thread.Sleep(100)
+            Assert.Equal(datei, File.ReadAllText(betrachter & ".txt").Trim())
         Finally
             haupt.Close()
+            Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", alt)
+            File.Delete(betrachter)
+            File.Delete(betrachter & ".txt")
         End Try
     End Sub
 
