@@ -158,16 +158,9 @@ Public Class frm_editor
         LoT_tmp = LoT_tmp.Replace(Absatzdoppel & "Short" & Absatzdoppel, Absatz_normal & "Short" & Absatz_normal)
         LoT_tmp = LoT_tmp.Replace(Absatzdoppel & "Description" & Absatzdoppel, Absatz_normal & "Description" & Absatz_normal)
         LoT_tmp = LoT_tmp.Replace(Absatzdoppel & "Short" & Absatzdoppel, Absatz_normal & "Short" & Absatz_normal)
-        LoT_tmp = LoT_tmp.Replace(AE_sonder, AE)
-        LoT_tmp = LoT_tmp.Replace(OE_sonder, OE)
-        LoT_tmp = LoT_tmp.Replace(UE_sonder, UE)
-        LoT_tmp = LoT_tmp.Replace(a_e_sonder, a_e)
-        LoT_tmp = LoT_tmp.Replace(o_e_sonder, o_e)
-        LoT_tmp = LoT_tmp.Replace(u_e_sonder, u_e)
-        LoT_tmp = LoT_tmp.Replace(ss_sonder, ss)
-        LoT_tmp = LoT_tmp.Replace(grad_zeichen_sonder, grad)
-        ' Removes the Creator line that every save puts in front of the description, so it does
-        ' not show up in the box.
+        ' Removes the Creator line that every save puts in front of the description, with the
+        ' three breaks a save writes after it, so it does not show up in the box.
+        LoT_tmp = LoT_tmp.Replace(Creator & Absatz_normal & Absatz_normal & Absatz_normal, "")
         LoT_tmp = LoT_tmp.Replace(Creator & Absatz_normal & Absatz_normal, "")
         LoT_tmp = LoT_tmp.Replace(Creator & Absatz_normal, "")
         ' The normalised text goes through a temp file only so the FileOpen/LineInput reader can
@@ -321,6 +314,12 @@ army_blue:
         txt_mission_allgemein.Text = army_allg
         txt_mission_blau.Text = army_blue_box
         txt_mission_rot.Text = army_red_box
+        ' The escapes become umlauts only in the boxes, so the temp file above stays ASCII:
+        ' LineInput reads it in the system code page on Windows but as UTF-8 under Mono.
+        For Each box As RichTextBox In {txt_mission_titel, txt_mission_kurz, txt_mission_beschreibung, txt_mission_allgemein, txt_mission_blau, txt_mission_rot}
+            box.Text = box.Text.Replace(AE_sonder, AE).Replace(OE_sonder, OE).Replace(UE_sonder, UE).Replace(a_e_sonder, a_e) _
+                .Replace(o_e_sonder, o_e).Replace(u_e_sonder, u_e).Replace(ss_sonder, ss).Replace(grad_zeichen_sonder, grad)
+        Next
         FileClose(datNr)
         File.Delete(tmpFn)
         ' Full path of the opened file; the save handlers prefer it over temp_prop_s.
@@ -461,9 +460,9 @@ weiter:
         Kurz = Kurz.Replace(Absatzdoppel, Absatz_neu)
         Kurz = Kurz.Replace(Absatz_neu & Absatz_neu & Absatz_neu & Absatz_neu, Absatz_neu)
         ' Short text and title must stay on one file line, so their line breaks are removed rather
-        ' than escaped.
+        ' than escaped. Under Mono the title box keeps the CRLF breaks it was filled with.
         Kurz = Kurz.Replace(Absatz_lf, "")
-        Titel = Titel.Replace(Absatz_lf, "")
+        Titel = Titel.Replace(Absatz_normal, "").Replace(Absatz_lf, "")
         ' Each of the three keyword lines ends with a real CRLF; by now all line breaks inside the
         ' values are escapes.
         Komplett = "Name " & Titel & Absatz_normal & _
@@ -592,7 +591,7 @@ Private Sub mnu_speichern_unter_Click(ByVal sender As System.Object, ByVal e As 
         Kurz = Kurz.Replace(Absatzdoppel, Absatz_neu)
         Kurz = Kurz.Replace(Absatz_neu & Absatz_neu & Absatz_neu & Absatz_neu, Absatz_neu)
         Kurz = Kurz.Replace(Absatz_lf, "")
-        Titel = Titel.Replace(Absatz_lf, "")
+        Titel = Titel.Replace(Absatz_normal, "").Replace(Absatz_lf, "")
         Komplett = "Name " & Titel & Absatz_normal & _
                           "Short " & Kurz & Absatz_normal & _
                           "Description " & Beschreibung & Absatz_normal
@@ -644,6 +643,10 @@ Private Sub mnu_speichern_unter_Click(ByVal sender As System.Object, ByVal e As 
     File_Name_Short = File_Name_Short.Replace(".properties", "")
     ' After frm_mission closes, non-empty clipboard text is taken as the path of a mission file.
     ' That file is copied next to the saved briefing, overwriting any file of the same name.
+    ' The picker's shared fields are set back first, as it expects them on entry: no map yet,
+    ' and the program folder that holds karten\.
+    frm_mission.misDat = ""
+    frm_mission.misDatPfad = My.Application.Info.DirectoryPath
     frm_mission.ShowDialog(Me)
     Fertig = Clipboard.GetText
     Dateiname = Speichern.FileName
@@ -762,26 +765,30 @@ End Sub
     ''' <summary>
     ''' SendKeys goes to the control that has focus, normally the rich text box being edited.
     ''' </summary>
-    Private Sub strip_copy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles strip_copy.Click
+    Private Sub strip_copy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles strip_copy.Click, mnu_copy.Click
         SendKeys.Send("^C")
     End Sub
 
-    Private Sub strip_cut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles strip_cut.Click
+    Private Sub strip_cut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles strip_cut.Click, mnu_cut.Click
         SendKeys.Send("^C")
         SendKeys.Send("^X")
     End Sub
 
-    Private Sub strip_paste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles strip_paste.Click
+    Private Sub strip_paste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles strip_paste.Click, mnu_paste.Click
         SendKeys.Send("^V")
     End Sub
 
-    Private Sub strip_del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles strip_del.Click
+    Private Sub strip_del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles strip_del.Click, mnu_delete.Click
         ' Delete is sent as a cut, so the removed text lands on the clipboard.
         SendKeys.Send("^X")
     End Sub
 
     Private Sub strip_undo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles strip_undo.Click
         SendKeys.Send("^Z")
+    End Sub
+
+    Private Sub mnu_close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_close.Click
+        Me.Close()
     End Sub
 
     Private Sub frm_editor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load

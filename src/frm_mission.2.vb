@@ -2,9 +2,9 @@ Partial Public Class frm_mission
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Shared, so one value serves every instance of this form and is set once, when the class is
-    ''' first used. Assigning it later changes the folder for every reader from then on.
-    ''' Application.StartupPath has no trailing separator, so a file name must be joined with one.
+    ''' Shared, so one value serves every instance of this form. cmd_ok_Click appends "\karten\" to
+    ''' it, so the editor's save as sets it back to the program folder before each showing of the
+    ''' picker. The folder has no trailing separator, so a file name must be joined with one.
     ''' </summary>
     Public Shared misDatPfad As String = Application.StartupPath.ToString
 

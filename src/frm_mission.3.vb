@@ -6,7 +6,8 @@ Partial Public Class frm_mission
     ''' file path and leaves that path on the clipboard. misDatPfad is shared state outside this
     ''' form. On entry it must hold the base folder without a trailing backslash. misDat must be
     ''' empty on entry, because the empty-selection test below is the only way this handler tells
-    ''' that no option matched, and the handler never clears misDat itself.
+    ''' that no option matched, and the handler never clears misDat itself. The editor's save as
+    ''' sets both before it shows the picker.
     ''' </summary>
     Private Sub cmd_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_ok.Click
         ' The maps subfolder is added to the shared path itself, not to a local copy, so every
@@ -714,8 +715,8 @@ Partial Public Class frm_mission
             ' misDat is still empty only when none of the tested options was checked, provided it
             ' was empty on entry as required above.
             If misDat = "" Then
-                ' The notice is shown, and the dialog is not closed, so the user can still pick a
-                ' map and press OK again.
+                ' The notice is shown, and the dialog is not closed (cmd_ok sets no DialogResult),
+                ' so the user can still pick a map and press OK again.
                 mldg_karte.Show()
                 ' This undoes the suffix added at the start, so the next click does not append it
                 ' a second time. Len("\karten\") is 8, so "C:\Game\karten\" (15 characters) is cut
@@ -727,7 +728,7 @@ Partial Public Class frm_mission
                 Exit Sub
             Else
                 ' On this path misDatPfad keeps the added "\karten\" suffix. Only the
-                ' empty-selection branch removes it.
+                ' empty-selection branch removes it; the next save as sets it back.
                 Exit Do
             End If
         Loop

@@ -2342,7 +2342,6 @@ Partial Class frm_mission
         '
         'cmd_ok
         '
-        Me.cmd_ok.DialogResult = System.Windows.Forms.DialogResult.OK
         resources.ApplyResources(Me.cmd_ok, "cmd_ok")
         Me.cmd_ok.Name = "cmd_ok"
         Me.cmd_ok.UseVisualStyleBackColor = True

@@ -60,8 +60,8 @@ Partial Public Class frm_mission
     ''' Being Shared, there is one value for the whole program rather than one per dialog. It
     ''' outlives closing and disposing this form, and the next instance of the form starts with
     ''' whatever was stored last. Because it is also Public, any code may overwrite it, so a reader
-    ''' gets the last written value, which need not be this dialog's pick. It stays Nothing until
-    ''' something assigns it.
+    ''' gets the last written value, which need not be this dialog's pick. The editor's save as
+    ''' sets it to "" before each showing of the picker.
     ''' </summary>
     Public Shared misDat As String
     ''' <summary>
