@@ -181,12 +181,10 @@ Public Class EditorTests
         Using w As New Dialogwaechter(Dialogwaechter.Datei(Path.Combine(Ordner, "a.properties")),
                                       Sub(f)
                                           DirectCast(f, frm_mission).cmd_ok.PerformClick()
-                                          f.BeginInvoke(New Action(Sub()
-                                                                       offen = f.Visible
-                                                                       hinweis = CalleFen.My.MyProject.Forms.mldg_karte.Visible
-                                                                       CalleFen.My.MyProject.Forms.mldg_karte.Close()
-                                                                       Karte("opt_kyu")(f)
-                                                                   End Sub))
+                                          offen = f.Visible AndAlso f.DialogResult = DialogResult.None
+                                          hinweis = CalleFen.My.MyProject.Forms.mldg_karte.Visible
+                                          CalleFen.My.MyProject.Forms.mldg_karte.Close()
+                                          Karte("opt_kyu")(f)
                                       End Sub)
             e.mnu_speichern_unter.PerformClick()
         End Using
