@@ -37,7 +37,6 @@ Namespace My
                     'Hier: Meine Dokumente als Arbeitsverzeichnis verwenden
                     WorkDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
                 End If
-                Return dir_value
             End Get
             Set(ByVal value As Object)
                 dir_value = CStr(value)

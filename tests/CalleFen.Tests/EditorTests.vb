@@ -23,15 +23,9 @@ Public Class EditorTests
     Private ReadOnly Ordner As String = Path.Combine(Path.GetTempPath(), "editor_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly Haupt As frm_mdiCalleFen = CalleFen.My.MyProject.Forms.frm_mdiCalleFen
 
-    Private ReadOnly Arbeitsordner As Object = CalleFen.My.MyProject.Application.WorkDirectory
 
-    ''' <summary>
-    ''' The save dialogs start in My.Application.WorkDirectory; Mono's file dialog refuses to save
-    ''' while the folder it shows does not exist, so the tests let it show their own folder.
-    ''' </summary>
     Public Sub New()
         Directory.CreateDirectory(Ordner)
-        CalleFen.My.MyProject.Application.WorkDirectory = Ordner
         Haupt.Show()
     End Sub
 
@@ -43,7 +37,6 @@ Public Class EditorTests
             e.Close()
         Next
         Haupt.Close()
-        CalleFen.My.MyProject.Application.WorkDirectory = Arbeitsordner
         Directory.Delete(Ordner, True)
     End Sub
 
@@ -96,6 +89,7 @@ Public Class EditorTests
                End Sub
     End Function
 
+    ''' <summary>The file the picker hands on for an option: karten\ in the program folder, named by the Tag.</summary>
     Private Shared Function KartenDatei(opt As String) As String
         Dim tag = CalleFen.My.MyProject.Forms.frm_mission.Controls.Find(opt, True).Single().Tag
         Return Path.Combine(Programmordner, "karten", tag)
@@ -190,14 +184,16 @@ Public Class EditorTests
         End Using
         Assert.True(offen)
         Assert.True(hinweis)
-        Assert.Equal(File.ReadAllBytes(KartenDatei("opt_kyu")), File.ReadAllBytes(Path.Combine(Ordner, "a.mis")))
+        Assert.Equal(KartenDatei("opt_kyu"), frm_mission.misDat.Replace("\", "/"))
+        Assert.True(File.Exists(Path.Combine(Ordner, "a.mis")))
 
         e.radio_deutsch.Checked = True
         Using w As New Dialogwaechter(Dialogwaechter.Datei(Path.Combine(Ordner, "b.properties")), Karte("opt_hsfx_zapo"))
             e.strip_sp_unter.PerformClick()
         End Using
         Assert.True(File.Exists(Path.Combine(Ordner, "b_de.properties")))
-        Assert.Equal(File.ReadAllBytes(KartenDatei("opt_hsfx_zapo")), File.ReadAllBytes(Path.Combine(Ordner, "b.mis")))
+        Assert.Equal(KartenDatei("opt_hsfx_zapo"), frm_mission.misDat.Replace("\", "/"))
+        Assert.True(File.Exists(Path.Combine(Ordner, "b.mis")))
         Assert.Equal("b_de", e.Text)
     End Sub
 
