@@ -3,7 +3,7 @@ Imports CalleFen
 Public Class BackupTests
     Implements IDisposable
 
-    Private ReadOnly IniPfad As String = Path.Combine(CalleFen.My.MyProject.Application.Info.DirectoryPath, "CalleFen.ini")
+    Private ReadOnly IniPfad As String = Path.Combine(Programmordner, "CalleFen.ini")
     Private ReadOnly Ordner As String = Path.Combine(Path.GetTempPath(), "cf_siko_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly Haupt As New frm_mdiCalleFen
 

@@ -13,9 +13,7 @@ Public Class ConfiniTests
         "Render_OpenGL", "DGen"}
     Private ReadOnly Ordner As String = Path.Combine(Path.GetTempPath(), "confini_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly Conf As String = Path.Combine(Ordner, "conf.ini")
-    ' The program's folder (My.Application.Info.DirectoryPath). Info is not asked here: asked first
-    ' from the test assembly, it would describe that assembly for every later test.
-    Private ReadOnly CalleFenIni As String = Path.Combine(Path.GetDirectoryName(GetType(frm_confini).Assembly.Location), "CalleFen.ini")
+    Private ReadOnly CalleFenIni As String = Path.Combine(Programmordner, "CalleFen.ini")
 
     Public Sub New()
         Directory.CreateDirectory(Ordner)

@@ -78,3 +78,23 @@ Public Class Dialogwaechter
         Uhr.Dispose()
     End Sub
 End Class
+
+''' <summary>What several tests need of the program beside its windows.</summary>
+Public Module Testumgebung
+    ''' <summary>
+    ''' The program's folder (My.Application.Info.DirectoryPath), where CalleFen.ini, karten\ and
+    ''' CalleFen.chm lie. Info is not asked here: asked first from the test assembly, it would describe
+    ''' that assembly for every later test.
+    ''' </summary>
+    Public ReadOnly Programmordner As String = Path.GetDirectoryName(GetType(CalleFen.frm_mdiCalleFen).Assembly.Location)
+
+    ''' <summary>Pumps messages until bis is true, at most for the given seconds; returns bis().</summary>
+    Public Function Warten(bis As Func(Of Boolean), sekunden As Integer) As Boolean
+        Dim ende = Date.Now.AddSeconds(sekunden)
+        While Not bis() AndAlso Date.Now < ende
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+        Return bis()
+    End Function
+End Module

@@ -19,7 +19,6 @@ Public Class EditorTests
     ''' The program's folder, where the build puts karten\ and the program keeps CalleFen.ini. Read
     ''' from the assembly: the first caller of My.Application.Info fixes which assembly it describes.
     ''' </summary>
-    Private Shared ReadOnly Programmordner As String = Path.GetDirectoryName(GetType(frm_editor).Assembly.Location)
     Private ReadOnly Ordner As String = Path.Combine(Path.GetTempPath(), "editor_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly Haupt As frm_mdiCalleFen = CalleFen.My.MyProject.Forms.frm_mdiCalleFen
 
@@ -66,19 +65,11 @@ Public Class EditorTests
         Return Haupt.ActiveMdiChild
     End Function
 
-    Private Shared Sub Warten(bis As Func(Of Boolean))
-        Dim ende = Date.Now.AddSeconds(5)
-        While Not bis() AndAlso Date.Now < ende
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-    End Sub
-
     ''' <summary>Puts the keyboard focus into a box of the active editor, as a click would.</summary>
     Private Shared Sub Fokus(e As frm_editor, box As RichTextBox)
         e.Activate()
         box.Focus()
-        Warten(Function() box.Focused)
+        Warten(Function() box.Focused, 5)
     End Sub
 
     ''' <summary>Answers the map picker: checks the option and presses OK.</summary>
@@ -220,7 +211,7 @@ Public Class EditorTests
         Fokus(e, e.txt_mission_rot)
         e.txt_mission_rot.Select(0, 0)
         SendKeys.Send("x")
-        Warten(Function() e.strip_sp.Enabled)
+        Warten(Function() e.strip_sp.Enabled, 5)
         Assert.Equal(Color.Red, e.BackColor)
         e.strip_sp.PerformClick()
         Assert.Equal(farbe, e.BackColor)
@@ -232,7 +223,7 @@ Public Class EditorTests
         Fokus(e, e.txt_mission_rot)
         e.txt_mission_rot.Select(0, 0)
         SendKeys.Send("y")
-        Warten(Function() e.strip_sp.Enabled)
+        Warten(Function() e.strip_sp.Enabled, 5)
         Using w As New Dialogwaechter(Dialogwaechter.Ergebnis(DialogResult.Yes))
             e.mnu_close.PerformClick()
             Assert.StartsWith("Datei wurde Geändert!: Die Datei mark wurde noch nicht gespeichert. Jetzt nachholen?", w.Gesehen.Single())
@@ -251,20 +242,20 @@ Public Class EditorTests
         Fokus(e, box)
         box.Select(0, 4)
         e.mnu_copy.PerformClick()
-        Warten(Function() Clipboard.GetText() = "eins")
+        Warten(Function() Clipboard.GetText() = "eins", 5)
         Assert.Equal("eins", Clipboard.GetText())
         box.Select(4, 5)
         e.mnu_cut.PerformClick()
-        Warten(Function() box.Text = "eins")
+        Warten(Function() box.Text = "eins", 5)
         Assert.Equal(" zwei", Clipboard.GetText())
         box.Select(0, 0)
         ' Mono's RichTextBox pastes a line break after the text; the tests look at the text only.
         e.mnu_paste.PerformClick()
-        Warten(Function() box.Text.StartsWith(" zweieins"))
+        Warten(Function() box.Text.StartsWith(" zweieins"), 5)
         Assert.StartsWith(" zweieins", box.Text)
         box.Select(0, 5)
         e.mnu_delete.PerformClick()
-        Warten(Function() box.Text.StartsWith("eins"))
+        Warten(Function() box.Text.StartsWith("eins"), 5)
         Assert.StartsWith("eins", box.Text)
     End Sub
 

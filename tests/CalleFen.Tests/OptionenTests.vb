@@ -3,7 +3,7 @@ Imports CalleFen
 Public Class OptionenTests
     Implements IDisposable
 
-    Private ReadOnly IniPfad As String = Path.Combine(CalleFen.My.MyProject.Application.Info.DirectoryPath, "CalleFen.ini")
+    Private ReadOnly IniPfad As String = Path.Combine(Programmordner, "CalleFen.ini")
     Private ReadOnly Ordner As String = Path.Combine(Path.GetTempPath(), "cf_opt_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly Haupt As New frm_mdiCalleFen
 
@@ -43,7 +43,7 @@ Public Class OptionenTests
         Assert.Equal(Ordner & "\Missions\Net\Cache", Wert("Directories", "Cache-Path"))
         Assert.Equal(Ordner & "\cod", Wert("Directories", "COD-Path"))
         Assert.Equal(Ordner & "\bak", Wert("Directories", "Backup-Path"))
-        Assert.Equal(CalleFen.My.MyProject.Application.Info.DirectoryPath & "\Update", Wert("Directories", "Update-Path"))
+        Assert.Equal(Programmordner & "\Update", Wert("Directories", "Update-Path"))
         Assert.Equal(Ordner & "\conf.ini", Wert("Files", "Confini"))
     End Sub
 

@@ -15,7 +15,7 @@ Public Class StartTests
         Dim app As New CalleFen.My.MyApplication
         Dim splash As CalleFen.frm_splash = Geschuetzt(app, "SplashScreen")
         splash.Show()
-        Assert.Equal("Version " & CalleFen.My.MyProject.Application.Info.Version.ToString(), splash.lbl_version.Text)
+        Assert.Equal("Version " & GetType(CalleFen.frm_splash).Assembly.GetName().Version.ToString(), splash.lbl_version.Text)
         Assert.StartsWith("©", splash.lbl_copy.Text)
         splash.Close()
 

@@ -9,7 +9,7 @@ Imports System.Threading
 Public Class UpdateTests
     Implements IDisposable
 
-    Private ReadOnly Ordner As String = CalleFen.My.MyProject.Application.Info.DirectoryPath
+    Private ReadOnly Ordner As String = Programmordner
     Private ReadOnly Ini As String = Path.Combine(Ordner, "CalleFen.ini")
     Private ReadOnly AltUpdate As String = CalleFen.My.Settings.update
     Private ReadOnly AltUpdateFile As String = CalleFen.My.Settings.update_file
@@ -46,16 +46,6 @@ Public Class UpdateTests
         Return adresse
     End Function
 
-    ''' <summary>Pumps messages until bis is true (at most 20 s).</summary>
-    Private Shared Sub Warten(bis As Func(Of Boolean))
-        Dim ende = DateTime.Now.AddSeconds(20)
-        While Not bis() AndAlso DateTime.Now < ende
-            Application.DoEvents()
-            Thread.Sleep(10)
-        End While
-        Assert.True(bis(), "Zeit abgelaufen")
-    End Sub
-
     ''' <summary>Runs the check as the main window's menu starts it; returns the dialog left open, if any.</summary>
     Private Function Pruefen(adresse As String) As Form
         CalleFen.My.Settings.update = adresse
@@ -64,7 +54,7 @@ Public Class UpdateTests
         haupt.Show()
         Dim pruefung = CalleFen.My.MyProject.Forms.frm_update
         haupt.mnu_update.PerformClick()
-        Warten(Function() pruefung.IsDisposed)
+        Assert.True(Warten(Function() pruefung.IsDisposed, 20), "Zeit abgelaufen")
         haupt.Close()
         Dim offen = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) TypeOf f Is CalleFen.mldg_update OrElse TypeOf f Is CalleFen.mldg_noupdate)
         If offen IsNot Nothing Then offen.Close()
@@ -106,7 +96,7 @@ Public Class UpdateTests
         dlg.Show()
         Using w As New Dialogwaechter(antworten)
             dlg.btn_ok.PerformClick()
-            Warten(Function() dlg.IsDisposed)
+            Assert.True(Warten(Function() dlg.IsDisposed, 20), "Zeit abgelaufen")
             Assert.Equal(100, dlg.DL_Progress.Value)
             Return w.Gesehen
         End Using
@@ -156,10 +146,7 @@ Public Class UpdateTests
         Try
             haupt.Show()
             haupt.mnu_inhalt.PerformClick()
-            Dim bis = Now.AddSeconds(10)
-            While Not File.Exists(betrachter & ".txt") AndAlso Now < bis
-                Thread.Sleep(50)
-            End While
+            Warten(Function() File.Exists(betrachter & ".txt"), 10)
             Thread.Sleep(100)
             Assert.Equal(datei, File.ReadAllText(betrachter & ".txt").Trim())
         Finally
