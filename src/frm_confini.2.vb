@@ -206,6 +206,8 @@ Partial Public Class frm_confini
                     ' therefore disappears too, whereas in every other section a repeated header
                     ' of its own stays as text.
                     container_il2 = container_il2.Replace(Absatz & il2, "")
+                    ' The creator line that the save writes first is removed the same way.
+                    container_il2 = container_il2.Replace(Absatz & Creator, "")
 
             End Select
 

@@ -167,6 +167,8 @@ lbl_il2:
                     ' runs after every appended line and removes every occurrence of that text
                     ' anywhere in container_il2, not only the header just read.
                     container_il2 = container_il2.Replace(Absatz & il2, "")
+                    ' The creator line that the save writes first is removed the same way.
+                    container_il2 = container_il2.Replace(Absatz & Creator, "")
             End Select
         Loop
 ' Control falls from a loop into the next label only after Peek has returned -1. The next loop

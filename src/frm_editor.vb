@@ -641,14 +641,14 @@ Private Sub mnu_speichern_unter_Click(ByVal sender As System.Object, ByVal e As 
     temp_prop_s = Speichern.FileName
     File_Name_Short = System.IO.Path.GetFileName(Speichern.FileName)
     File_Name_Short = File_Name_Short.Replace(".properties", "")
-    ' After frm_mission closes, non-empty clipboard text is taken as the path of a mission file.
+    ' After frm_mission closes, a non-empty misDat is taken as the path of a mission file.
     ' That file is copied next to the saved briefing, overwriting any file of the same name.
     ' The picker's shared fields are set back first, as it expects them on entry: no map yet,
     ' and the program folder that holds karten\.
     frm_mission.misDat = ""
     frm_mission.misDatPfad = My.Application.Info.DirectoryPath
     frm_mission.ShowDialog(Me)
-    Fertig = Clipboard.GetText
+    Fertig = frm_mission.misDat
     Dateiname = Speichern.FileName
     ' Suffixed names must be handled before the plain one. For example, "C:\m\raid_en.properties"
     ' becomes "C:\m\raid.mis"; the other order would give "raid_en.mis".
@@ -660,7 +660,7 @@ Private Sub mnu_speichern_unter_Click(ByVal sender As System.Object, ByVal e As 
     If Fertig = "" Then
     Else
         File.Copy(Fertig, Dateiname, True)
-        ' Cleared so a later save as does not copy the same file again.
+        ' Clears the path that the picker left on the clipboard.
         Clipboard.Clear()
     End If
     Me.Text = File_Name_Short

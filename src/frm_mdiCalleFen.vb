@@ -67,7 +67,7 @@ Partial Public Class frm_mdiCalleFen
     End Sub
 
     Private Sub ExitToolsStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_exit.Click
-        Application.Exit()
+        Me.Close()
     End Sub
 
     Protected Overrides Sub OnFormClosing(ByVal e As System.Windows.Forms.FormClosingEventArgs)

@@ -34,7 +34,9 @@ Public Class mldg_restore
             End If
             Counter += 1
             ' Counter is local to each call, so the bar shows the position among the current
-            ' folder's subfolders; Value must stay within Maximum.
+            ' folder's subfolders; Maximum is set to their count first, as a nested call has set
+            ' it to its own.
+            Me.ProgressBar1.Maximum = Dirs.Length
             Me.ProgressBar1.Value = Counter
         Next
     End Sub

@@ -33,8 +33,9 @@ Public Class mldg_siko
             End If
             CountFiles = CountFiles + 1
             ' Each recursive call has its own CountFiles starting at 0. The bar therefore shows
-            ' the subfolder index of the current level, and it must stay within Maximum, or
-            ' setting Value throws ArgumentOutOfRangeException.
+            ' the subfolder index of the current level; Maximum is set to this level's count
+            ' first, as a nested call has set it to its own.
+            ProgressBar1.Maximum = folders.Length
             ProgressBar1.Value = CInt(CountFiles)
         Next
 

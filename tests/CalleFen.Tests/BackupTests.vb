@@ -90,6 +90,19 @@ Public Class BackupTests
     End Sub
 
     <Fact>
+    Public Sub BackupUndRestore_KopierenAuchMehrAls100Unterordner()
+        OrdnerEinstellen()
+        Dim dateien = Enumerable.Range(1, 105).Select(Function(i) "Net/COOP/Sammlung/m" & i & "/m.mis").Concat({"Net/COOP/Serie/s.mis"}).ToArray()
+        Anlegen(dateien.Select(Function(d) "il2/Missions/" & d).ToArray())
+        Ausfuehren(Of mldg_siko)(Haupt.mnu_backup, Function(f) f.radio_coop)
+        Assert.All(dateien, Sub(d) Assert.True(File.Exists(Datei("bak/" & d)), d))
+
+        Directory.Delete(Datei("il2/Missions/Net/COOP"), True)
+        Ausfuehren(Of mldg_restore)(Haupt.mnu_restore, Function(f) f.radio_coop)
+        Assert.All(dateien, Sub(d) Assert.True(File.Exists(Datei("il2/Missions/" & d)), d))
+    End Sub
+
+    <Fact>
     Public Sub OhneOrdner_ZeigenCacheBackupUndRestoreDenHinweis()
         Haupt.strip_cachedel.PerformClick()
         Assert.True(CalleFen.My.MyProject.Forms.mldg_il2path.Visible)

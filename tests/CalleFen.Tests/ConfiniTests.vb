@@ -85,6 +85,11 @@ Public Class ConfiniTests
             f.btn_confini_save.PerformClick()
         End Using
         Assert.Contains("[sound]" & vbCrLf & "x=1" & vbCrLf, File.ReadAllText(zweite))
+        ' Loaded again, the creator line that the save wrote stays out of [il2].
+        Using w As New Dialogwaechter(Dialogwaechter.Datei(zweite))
+            f.btn_confini_load.PerformClick()
+        End Using
+        Assert.Equal("", f.txt_il2.Text)
         haupt.Dispose()
     End Sub
 
@@ -107,14 +112,19 @@ Public Class ConfiniTests
         Assert.Equal({"[window]", "a=window", "b=window", "neu=window", "[GLPROVIDER]"}, zeilen.Skip(Array.IndexOf(zeilen, "[window]")).Take(5))
         f.Close()
 
-        ' Opened again, every box holds what was saved; [il2] also gets the comment line.
+        ' Opened again, every box holds what was saved, the creator line not in [il2]; saved
+        ' again unchanged, the file stays the same.
         f = CalleFen.My.MyProject.Forms.frm_confini
         f.Show()
         Dim nachher = Reiter(f)
-        Assert.Equal({"", ";Briefing created by Maxi's CalleFen"}.Concat(vorher(0).Value.Skip(1)), nachher(0).Value)
-        Assert.Equal(vorher.Skip(1).Take(19), nachher.Skip(1).Take(19))
+        Assert.Equal(vorher.Take(20), nachher.Take(20))
         Assert.Equal({"", "neu=rts_mouse"}, nachher(20).Value)
         Assert.Equal(vorher.Skip(21), nachher.Skip(21))
+        Dim gespeichert = File.ReadAllText(Conf)
+        Using w As New Dialogwaechter(Dialogwaechter.Ergebnis(DialogResult.OK))
+            f.btn_confini_save.PerformClick()
+        End Using
+        Assert.Equal(gespeichert, File.ReadAllText(Conf))
     End Sub
 
     <Fact>

@@ -191,6 +191,12 @@ Public Class EditorTests
     <Fact>
     Public Sub SpeichernUnter_AbbrechenSagtEsUndKopiertKeineKarte()
         Dim e = Neuer()
+        ' A word copied before: the save as must not take it for a map file.
+        e.txt_mission_titel.Text = "Wort"
+        Fokus(e, e.txt_mission_titel)
+        e.txt_mission_titel.SelectAll()
+        e.mnu_copy.PerformClick()
+        Warten(Function() Clipboard.GetText() = "Wort", 5)
         Using w As New Dialogwaechter(Dialogwaechter.Datei(Path.Combine(Ordner, "c.properties")),
                                       Sub(f) f.BeginInvoke(New Action(AddressOf DirectCast(f, frm_mission).cmd_cancel.PerformClick)),
                                       Dialogwaechter.Ergebnis(DialogResult.OK))

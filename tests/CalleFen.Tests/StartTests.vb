@@ -36,4 +36,34 @@ Public Class StartTests
         Assert.NotNull(haupt.mnu_icons.Image)
         haupt.Close()
     End Sub
+
+    ''' <summary>
+    ''' Datei > Beenden with a changed briefing ends the program's message loop, after the main
+    ''' window has asked whether to close (Ja) and the editor whether to save (Nein). The program
+    ''' runs on a thread of its own, with its own Application.Run.
+    ''' </summary>
+    <Fact>
+    Public Sub Beenden_MitGeaenderterPropertie_FragtUndBeendetDasProgramm()
+        Dim gesehen As New List(Of String)
+        Dim programm As New Threading.Thread(
+            Sub()
+                Dim haupt As New CalleFen.frm_mdiCalleFen
+                Dim antwort As Action(Of Form) = Sub(f) f.DialogResult = If(f.Text = "Anwendung schließen:", DialogResult.Yes, DialogResult.No)
+                Dim w As New Dialogwaechter(antwort, antwort)
+                AddHandler haupt.Shown, Sub()
+                                            haupt.mnu_neu.PerformClick()
+                                            CType(haupt.MdiChildren.Single(), CalleFen.frm_editor).txt_mission_titel.Modified = True
+                                            haupt.mnu_exit.PerformClick()
+                                        End Sub
+                Application.Run(haupt)
+                gesehen.AddRange(w.Gesehen)
+                w.Dispose()
+            End Sub) With {.IsBackground = True}
+        programm.SetApartmentState(Threading.ApartmentState.STA)
+        programm.Start()
+        Assert.True(programm.Join(20000))
+        Assert.Equal(2, gesehen.Count)
+        Assert.Contains(gesehen, Function(g) g.StartsWith("Datei wurde Geändert!: Die Datei Neue Propertie 1 wurde noch nicht gespeichert."))
+        Assert.Contains(gesehen, Function(g) g.StartsWith("Anwendung schließen:: Folgende Fenster sind noch geöffnet:"))
+    End Sub
 End Class
