@@ -38,8 +38,8 @@ Public Class StartTests
     End Sub
 
     ''' <summary>
-    ''' Datei > Beenden with a changed briefing ends the program's message loop, after the main
-    ''' window has asked whether to close (Ja) and the editor whether to save (Nein). The program
+    ''' Datei > Beenden with a changed briefing ends the program's message loop, after the editor
+    ''' has asked whether to save (Nein) and the main window whether to close (Ja). The program
     ''' runs on a thread of its own, with its own Application.Run.
     ''' </summary>
     <Fact>
