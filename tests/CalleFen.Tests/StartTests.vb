@@ -45,6 +45,10 @@ Public Class StartTests
     <Fact>
     Public Sub Beenden_MitGeaenderterPropertie_FragtUndBeendetDasProgramm()
         Dim gesehen As New List(Of String)
+        ' Mono's WindowsFormsSynchronizationContext posts every callback to one control, made on
+        ' the first thread that uses the type. Made here on the test thread, it is not lost with
+        ' the program thread below, so later tests still get WebClient's events.
+        Dim kontext As New WindowsFormsSynchronizationContext()
         Dim programm As New Threading.Thread(
             Sub()
                 Dim haupt As New CalleFen.frm_mdiCalleFen
