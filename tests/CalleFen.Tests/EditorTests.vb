@@ -15,10 +15,6 @@ Public Class EditorTests
     Private Shared ReadOnly Erwartet As String() =
         {"Flug über Köln", "Start bei 20° Ärger", "Zeile eins" & vbLf & "Zeile zwei mit ß", "Für alle", "Blau: Ölfelder", "Rot: Übergang"}
 
-    ''' <summary>
-    ''' The program's folder, where the build puts karten\ and the program keeps CalleFen.ini. Read
-    ''' from the assembly: the first caller of My.Application.Info fixes which assembly it describes.
-    ''' </summary>
     Private ReadOnly Ordner As String = Path.Combine(Path.GetTempPath(), "editor_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly Haupt As frm_mdiCalleFen = CalleFen.My.MyProject.Forms.frm_mdiCalleFen
 
