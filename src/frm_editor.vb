@@ -96,7 +96,7 @@ Public Class frm_editor
         ' Nothing to save until a box or the language changes.
         strip_sp.Enabled = False
         ' Leaves empty text on the clipboard, replacing whatever the user had there. The save-as
-        ' handler copies a mission file only when the clipboard text is non-empty.
+        ' handler takes its mission file from frm_mission.misDat, not from the clipboard.
         data.SetData(DataFormats.Text, "")
         Clipboard.SetDataObject(data)
     End Sub
