@@ -3,7 +3,7 @@ Public Class frm_converter
     Dim Info_name As String
     Dim il2_open As New OpenFileDialog
     Dim cod_save As New SaveFileDialog
-    Dim il2_temp As String
+    Dim il2_temp As String = ""
     Dim cod_loc As String
     Dim Dateiname_bereinigt As String
     Private Sub btn_il2_load_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_il2_load.Click
@@ -19,14 +19,14 @@ Public Class frm_converter
             If il2_open_result = DialogResult.Cancel Then Exit Sub
         End With
         Dim il2_open_stream As New FileStream(il2_open.FileName, FileMode.Open, FileAccess.Read)
-        Dim il2_open_lesen As New StreamReader(il2_open_stream)
+        Dim il2_open_lesen As New StreamReader(il2_open_stream, System.Text.Encoding.Default)
         ' Only the first line is read here; the whole text is read separately below.
         Info_name = il2_open_lesen.ReadLine()
         il2_open_lesen.Close()
         il2_open_stream.Close()
         txt_cod.Clear()
         txt_il2.Clear()
-        txt_il2.Text = File.ReadAllText(il2_open.FileName)
+        txt_il2.Text = File.ReadAllText(il2_open.FileName, System.Text.Encoding.Default)
         il2_temp = ""
         ' Conversion works on this copy, so edits typed into txt_il2 after loading are not
         ' converted.
@@ -70,8 +70,9 @@ Public Class frm_converter
         Dateiname_bereinigt = il2_open.FileName.Replace(".properties", "")
         Dateiname_bereinigt = Dateiname_bereinigt.Replace("_", " ")
         ' The first line of the file minus its "Name " prefix, e.g. "Name Bombing Run" gives
-        ' "Bombing Run", fills the name and both captions of the [Info] block.
-        Info_name = Info_name.Replace("Name ", "")
+        ' "Bombing Run", fills the name and both captions of the [Info] block. With no file loaded,
+        ' or an empty one, there is no first line; Replace then gives Nothing, which joins as "".
+        Info_name = Replace(Info_name, "Name ", "")
         Dim Info_Text As String = Info_name & vbCrLf & "<Description>" & vbCrLf & "<Slide>" & vbCrLf & vbCrLf & "<Caption>" & vbCrLf & Info_name & vbCrLf & "<Slide>" & vbCrLf & vbCrLf & "<Caption>" & vbCrLf & Info_name & vbCrLf
 
 

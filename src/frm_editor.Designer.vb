@@ -9,6 +9,9 @@ Partial Class frm_editor
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            ' The registry keys that OnLoad opened are released with the form.
+            If disposing AndAlso il2_reg32 IsNot Nothing Then il2_reg32.Close()
+            If disposing AndAlso il2_reg64 IsNot Nothing Then il2_reg64.Close()
         Finally
             MyBase.Dispose(disposing)
         End Try

@@ -108,7 +108,8 @@ Public Class frm_editor
     ''' every keyword and tag stands on a line of its own, and is then read line by line.
     ''' </summary>
     Public Sub TextdokumentÖffnen(ByVal Dateiname As String)
-        LoT_tmp = My.Computer.FileSystem.ReadAllText(Dateiname)
+        ' Read in the system code page that the save handlers write with.
+        LoT_tmp = My.Computer.FileSystem.ReadAllText(Dateiname, Encoding.Default)
         ' The double-escape replacements must run before the single ones, or one "\n" would be
         ' left in front of each tag.
         LoT_tmp = LoT_tmp.Replace(Absatz_neu & Absatz_neu & army_red, army_red)
@@ -158,15 +159,24 @@ Public Class frm_editor
         LoT_tmp = LoT_tmp.Replace(Absatzdoppel & "Short" & Absatzdoppel, Absatz_normal & "Short" & Absatz_normal)
         LoT_tmp = LoT_tmp.Replace(Absatzdoppel & "Description" & Absatzdoppel, Absatz_normal & "Description" & Absatz_normal)
         LoT_tmp = LoT_tmp.Replace(Absatzdoppel & "Short" & Absatzdoppel, Absatz_normal & "Short" & Absatz_normal)
+        LoT_tmp = LoT_tmp.Replace(AE_sonder, AE)
+        LoT_tmp = LoT_tmp.Replace(OE_sonder, OE)
+        LoT_tmp = LoT_tmp.Replace(UE_sonder, UE)
+        LoT_tmp = LoT_tmp.Replace(a_e_sonder, a_e)
+        LoT_tmp = LoT_tmp.Replace(o_e_sonder, o_e)
+        LoT_tmp = LoT_tmp.Replace(u_e_sonder, u_e)
+        LoT_tmp = LoT_tmp.Replace(ss_sonder, ss)
+        LoT_tmp = LoT_tmp.Replace(grad_zeichen_sonder, grad)
         ' Removes the Creator line that every save puts in front of the description, with the
         ' three breaks a save writes after it, so it does not show up in the box.
         LoT_tmp = LoT_tmp.Replace(Creator & Absatz_normal & Absatz_normal & Absatz_normal, "")
         LoT_tmp = LoT_tmp.Replace(Creator & Absatz_normal & Absatz_normal, "")
         LoT_tmp = LoT_tmp.Replace(Creator & Absatz_normal, "")
         ' The normalised text goes through a temp file only so the FileOpen/LineInput reader can
-        ' split it into lines. The file is deleted once the boxes are filled.
+        ' split it into lines. The file is deleted once the boxes are filled. It is written in the
+        ' encoding LineInput reads: the system code page on Windows, UTF-8 under Mono.
         Dim tmpFn As String = System.IO.Path.GetTempFileName()
-        System.IO.File.WriteAllText(tmpFn, LoT_tmp, Encoding.Default)
+        System.IO.File.WriteAllText(tmpFn, LoT_tmp, If(Type.GetType("Mono.Runtime") Is Nothing, Encoding.Default, New UTF8Encoding(False)))
         FileOpen(datNr, tmpFn, OpenMode.Input)
         LoT_tmp = ""
         ' Title section: runs until the "Short" or "Description" keyword line. The first line
@@ -314,28 +324,21 @@ army_blue:
         txt_mission_allgemein.Text = army_allg
         txt_mission_blau.Text = army_blue_box
         txt_mission_rot.Text = army_red_box
-        ' The escapes become umlauts only in the boxes, so the temp file above stays ASCII:
-        ' LineInput reads it in the system code page on Windows but as UTF-8 under Mono.
-        For Each box As RichTextBox In {txt_mission_titel, txt_mission_kurz, txt_mission_beschreibung, txt_mission_allgemein, txt_mission_blau, txt_mission_rot}
-            box.Text = box.Text.Replace(AE_sonder, AE).Replace(OE_sonder, OE).Replace(UE_sonder, UE).Replace(a_e_sonder, a_e) _
-                .Replace(o_e_sonder, o_e).Replace(u_e_sonder, u_e).Replace(ss_sonder, ss).Replace(grad_zeichen_sonder, grad)
-        Next
         FileClose(datNr)
         File.Delete(tmpFn)
         ' Full path of the opened file; the save handlers prefer it over temp_prop_s.
         temp_prop_oe = Dateiname
         File_Name_Short = System.IO.Path.GetFileName(Dateiname)
         File_Name_Short = File_Name_Short.Replace(".properties", "")
-        ' The suffix is matched anywhere in the name and tested in the order de, en, ru, fr. The
-        ' first hit sets the language radio, which the save code uses to pick the suffix it
-        ' writes.
-        If File_Name_Short.Contains("_de") Then
+        ' The suffix is matched at the end of the name, where the save code writes it, and sets
+        ' the language radio, which the save code uses to pick the suffix it writes.
+        If File_Name_Short.EndsWith("_de") Then
             radio_deutsch.Checked = True
-        ElseIf File_Name_Short.Contains("_en") Then
+        ElseIf File_Name_Short.EndsWith("_en") Then
             radio_englisch.Checked = True
-        ElseIf File_Name_Short.Contains("_ru") Then
+        ElseIf File_Name_Short.EndsWith("_ru") Then
             radio_russisch.Checked = True
-        ElseIf File_Name_Short.Contains("_fr") Then
+        ElseIf File_Name_Short.EndsWith("_fr") Then
             radio_franzoesisch.Checked = True
         Else
             radio_neutral.Checked = True
@@ -637,8 +640,10 @@ Private Sub mnu_speichern_unter_Click(ByVal sender As System.Object, ByVal e As 
             My.Computer.FileSystem.WriteAllText(Speichern.FileName, Komplett, False, Encoding.Default)
         End If
     End With
-    ' Unlike the plain save, this keeps the full path.
+    ' Unlike the plain save, this keeps the full path. The saved file is also the one that the
+    ' save handlers now prefer, so a plain save after this writes to it.
     temp_prop_s = Speichern.FileName
+    temp_prop_oe = Speichern.FileName
     File_Name_Short = System.IO.Path.GetFileName(Speichern.FileName)
     File_Name_Short = File_Name_Short.Replace(".properties", "")
     ' After frm_mission closes, a non-empty misDat is taken as the path of a mission file.

@@ -58,9 +58,9 @@ Partial Public Class frm_mdiCalleFen
                 ChildForm.MdiParent = Me
                 ChildForm.TextdokumentÖffnen(öffnen.FileName)
                 temp_prop_oe = öffnen.FileName.Replace(".properties", "")
-                ' This stores the full path of the chosen file, which the next open passes as
+                ' This stores the folder of the chosen file, which the next open passes as
                 ' InitialDirectory.
-                My.Settings.Startpfad = System.IO.Path.GetFullPath(öffnen.FileName)
+                My.Settings.Startpfad = System.IO.Path.GetDirectoryName(öffnen.FileName)
                 Me.Show()
             End With
         End If

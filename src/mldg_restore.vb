@@ -42,7 +42,8 @@ Public Class mldg_restore
     End Sub
 
     Private Sub btn_ja_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ja.Click
-        ' A failing step does not stop the rest; the dialog still closes and reports success.
+        ' A failing step does not stop the rest; a failed copy is then reported, and the dialog
+        ' stays open.
         On Error Resume Next
         Dim BackupPath, Pfad, COOPPath, GangbangPath, CampaignPath, SinglePath As String
         Dim Cur As Cursor = Me.Cursor
@@ -91,6 +92,10 @@ Public Class mldg_restore
         Me.Cursor = Cursors.WaitCursor
         CopyFolderRestore(Pfad0, Pfad1, True)
         Me.Cursor = Cur
+        If Err.Number <> 0 Then
+            MsgBox("Es ist ein Fehler aufgetreten:" & vbNewLine & Err.Description, vbCritical, "F E H L E R !")
+            Exit Sub
+        End If
         Me.Close()
         mldg_backup_erfolg.Show()
 

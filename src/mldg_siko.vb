@@ -2,6 +2,12 @@ Imports System.ComponentModel
 
 Public Class mldg_siko
     ''' <summary>
+    ''' The backup folder of the running backup, with \ as separator and no trailing one.
+    ''' CopyFolderSiko skips it at every level, so a backup folder inside the missions tree is not
+    ''' copied into itself.
+    ''' </summary>
+    Private Ziel As String
+    ''' <summary>
     ''' Copies Path recursively into NewPath and creates NewPath when it is missing. Each file keeps
     ''' its name, so files from different levels never clash within one target folder.
     ''' </summary>
@@ -26,9 +32,9 @@ Public Class mldg_siko
         Next
         Dim FolderCount As Long
         For FolderCount = 0 To folders.Length - 1
-            ' The comparison is an exact string match, so the target is only skipped when it is
-            ' spelled exactly as GetDirectories returns it.
-            If folders(FolderCount) <> NewPath Then '1. verhindern, dass unterverzeichnis des neuen pfades ebenfalls in die rekursion gerät und somit ebenfalls kopiert wird 
+            ' Each subfolder is compared with Ziel, the backup's own folder, not with this level's
+            ' NewPath; both with \ as separator and without case, as Windows names them.
+            If Not String.Equals(folders(FolderCount).Replace("/", "\"), Ziel, StringComparison.OrdinalIgnoreCase) Then '1. verhindern, dass unterverzeichnis des neuen pfades ebenfalls in die rekursion gerät und somit ebenfalls kopiert wird 
                 CopyFolderSiko(folders(FolderCount), NewPath & "\" & System.IO.Path.GetFileName(folders(FolderCount)), True)
             End If
             CountFiles = CountFiles + 1
@@ -43,7 +49,8 @@ Public Class mldg_siko
 
 
     Private Sub btn_ja_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ja.Click
-        ' Every failing statement is passed over and the handler goes on with the next one.
+        ' Every failing statement is passed over and the handler goes on with the next one; a
+        ' failed copy is then reported, and the dialog stays open.
         On Error Resume Next
         Dim sourcepath, BackupLocieren, BackupCoop, BackupCampaign, BackupDog, BackupSingle, targetpath, alteropath As String
         Dim oldCursor As Cursor = Cursor
@@ -63,6 +70,13 @@ Public Class mldg_siko
 
         ' Without a missions or backup root there is nothing to copy from or into.
         If MissionsPath = "" Or BackupLocieren = "" Then
+            mldg_zipfehler.Show()
+            Exit Sub
+        End If
+        ' The same goes for a kind whose own folder is not set; this is found before its backup
+        ' is emptied.
+        If (radio_coop.Checked And BackupCoop = "") Or (radio_campaign.Checked And BackupCampaign = "") Or _
+           (radio_dog.Checked And BackupDog = "") Or (radio_single.Checked And BackupSingle = "") Then
             mldg_zipfehler.Show()
             Exit Sub
         End If
@@ -137,11 +151,19 @@ Public Class mldg_siko
 
         Cursor = Cursors.WaitCursor ' Cursor wird geändert
 
-        ' An empty source here means the type's ini key was not set. By this point the target
-        ' folder has already been emptied.
+        ' An empty source here would mean the type's ini key was not set, which the check above
+        ' has already ruled out. Errors of the deletes above are cleared: a missing folder is
+        ' fine there, and a file that could not be deleted fails the copy again.
         If sourcepath <> "" And targetpath <> "" Then
 
+            Ziel = targetpath.Replace("/", "\").TrimEnd("\"c)
+            Err.Clear()
             CopyFolderSiko(sourcepath, targetpath, True)
+            If Err.Number <> 0 Then
+                Cursor = oldCursor
+                MsgBox("Es ist ein Fehler aufgetreten:" & vbNewLine & Err.Description, vbCritical, "F E H L E R !")
+                Exit Sub
+            End If
 
         Else
             Cursor = oldCursor

@@ -19,6 +19,9 @@ Public Class mldg_update
 
             If folder_dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                 u_path = folder_dialog.SelectedPath
+            Else
+                ' Without a chosen folder nothing is stored and nothing is downloaded.
+                Exit Sub
             End If
 
             ini_datei.WertSchreiben("Directories", "Update-Path", u_path)
@@ -62,6 +65,13 @@ Public Class mldg_update
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub httpclient_DownloadFileCompleted(sender As Object, e As AsyncCompletedEventArgs) Handles httpclient.DownloadFileCompleted
+        ' Each OK click makes its own client; the finished one is released here.
+        DirectCast(sender, WebClient).Dispose()
+        ' A failed download is reported as an error, and the dialog stays open.
+        If e.Error IsNot Nothing Then
+            MsgBox("Es ist ein Fehler aufgetreten:" + vbNewLine + e.Error.ToString(), vbCritical, "F E H L E R !")
+            Exit Sub
+        End If
         ' Hier nun die Info ausgeben, dass Downloa erfolgreich war und das Update installiert werden kann.
         Dim my_path As String = My.Application.Info.DirectoryPath + "\CalleFen.ini"
         Dim ini_datei As SyrinoINI = New SyrinoINI(my_path)

@@ -37,6 +37,8 @@ Namespace My
                     'Hier: Meine Dokumente als Arbeitsverzeichnis verwenden
                     WorkDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
                 End If
+                If key IsNot Nothing Then key.Close()
+                If key2 IsNot Nothing Then key2.Close()
             End Get
             Set(ByVal value As Object)
                 dir_value = CStr(value)

@@ -7,12 +7,12 @@ Public Class BackupTests
     Private ReadOnly Ordner As String = Path.Combine(Path.GetTempPath(), "cf_siko_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly Haupt As New frm_mdiCalleFen
 
-    ''' <summary>Sets the IL-2 folder (Ordner/il2) and the backup folder (Ordner/bak) in the options.</summary>
-    Private Sub OrdnerEinstellen()
+    ''' <summary>Sets the IL-2 folder (Ordner/il2) and the backup folder (Ordner/bak unless given) in the options.</summary>
+    Private Sub OrdnerEinstellen(Optional bak As String = "bak")
         Dim opt = CalleFen.My.MyProject.Forms.frm_optionen
         opt.Show()
         opt.txt_il2_missionsverzeichnis.Text = Path.Combine(Ordner, "il2")
-        opt.txt_Backup_verzeichnis.Text = Path.Combine(Ordner, "bak")
+        opt.txt_Backup_verzeichnis.Text = Path.Combine(Ordner, bak)
         opt.btn_window_close.PerformClick()
     End Sub
 
@@ -100,6 +100,48 @@ Public Class BackupTests
         Directory.Delete(Datei("il2/Missions/Net/COOP"), True)
         Ausfuehren(Of mldg_restore)(Haupt.mnu_restore, Function(f) f.radio_coop)
         Assert.All(dateien, Sub(d) Assert.True(File.Exists(Datei("il2/Missions/" & d)), d))
+    End Sub
+
+    <Fact>
+    Public Sub Backup_OrdnerTiefImMissionsordner_WirdNichtInSichSelbstKopiert()
+        OrdnerEinstellen("il2/Missions/Sub/Bak")
+        Anlegen("il2/Missions/top.mis", "il2/Missions/Sub/s.mis")
+        Using w As New Dialogwaechter(Dialogwaechter.Ergebnis(DialogResult.OK))
+            Ausfuehren(Of mldg_siko)(Haupt.mnu_backup, Function(f) f.radio_alles)
+        End Using
+        Assert.True(File.Exists(Datei("il2/Missions/Sub/Bak/top.mis")))
+        Assert.True(File.Exists(Datei("il2/Missions/Sub/Bak/Sub/s.mis")))
+        Assert.False(Directory.Exists(Datei("il2/Missions/Sub/Bak/Sub/Bak")))
+    End Sub
+
+    <Fact>
+    Public Sub BackupUndRestore_FehlschlagMeldetDenFehler_ArtOhneOrdnerLoeschtNichts()
+        OrdnerEinstellen()
+        ' Neither il2/Missions/Single nor bak/Campaign exists, so each copy fails at its start.
+        For Each fall In {(knopf:=Haupt.mnu_backup, art:="radio_single"), (knopf:=Haupt.mnu_restore, art:="radio_campaign")}
+            fall.knopf.PerformClick()
+            Dim f = Application.OpenForms.OfType(Of Form).Single(Function(x) TypeOf x Is mldg_siko Or TypeOf x Is mldg_restore)
+            CType(f.Controls.Find(fall.art, True).Single(), RadioButton).Checked = True
+            Using w As New Dialogwaechter(Dialogwaechter.Ergebnis(DialogResult.OK))
+                CType(f.Controls("btn_ja"), Button).PerformClick()
+                Assert.StartsWith("F E H L E R !: Es ist ein Fehler aufgetreten:", Assert.Single(w.Gesehen))
+            End Using
+            Assert.True(f.Visible)
+            Assert.False(CalleFen.My.MyProject.Forms.mldg_backup_erfolg.Visible)
+            f.Close()
+        Next
+
+        ' A kind whose folder is not set gets the notice before its old backup is deleted.
+        Call New SyrinoINI(IniPfad).WertSchreiben("Directories", "COOP-Path", "")
+        Anlegen("bak/Net/COOP/alt.mis")
+        Haupt.mnu_backup.PerformClick()
+        Dim siko = Application.OpenForms.OfType(Of mldg_siko).Single()
+        siko.radio_coop.Checked = True
+        siko.btn_ja.PerformClick()
+        Assert.True(CalleFen.My.MyProject.Forms.mldg_zipfehler.Visible)
+        CalleFen.My.MyProject.Forms.mldg_zipfehler.btn_ok.PerformClick()
+        siko.Close()
+        Assert.True(File.Exists(Datei("bak/Net/COOP/alt.mis")))
     End Sub
 
     <Fact>

@@ -61,6 +61,25 @@ Public Class ConverterTests
     End Sub
 
     <Fact>
+    Public Sub Konvertieren_OhneOderMitLeererDateiGibtNichts_AkzenteDerCodepageBleiben()
+        Dim f = CalleFen.My.MyProject.Forms.frm_converter
+        f.Show()
+        f.btn_convert.PerformClick()
+        Assert.Equal("", f.txt_cod.Text)
+        File.WriteAllText(Quelle, "")
+        Geladen().btn_convert.PerformClick()
+        Assert.Equal("", f.txt_cod.Text)
+
+        ' The editor saves in the system code page; the name line and the text are read in it.
+        File.WriteAllText(Quelle, "Name Café" & vbCrLf & "Short K" & vbCrLf & "Description Déjà vu" & vbCrLf, Text.Encoding.Default)
+        Geladen().btn_convert.PerformClick()
+        Assert.Contains("<Caption>" & vbCrLf & "Café" & vbCrLf, f.txt_cod.Text)
+        Assert.Contains(vbCrLf & "Déjà vu", f.txt_cod.Text)
+        f.txt_cod.Modified = False
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub Speichern_BietetJeSpracheDasKuerzelAnUndSchreibtUtf8()
         Dim f = Geladen()
         f.btn_convert.PerformClick()

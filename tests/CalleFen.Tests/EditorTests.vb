@@ -32,6 +32,8 @@ Public Class EditorTests
             e.Close()
         Next
         Haupt.Close()
+        ' Each test starts with a new map picker, with no map chosen.
+        CalleFen.My.MyProject.Forms.frm_mission = Nothing
         Directory.Delete(Ordner, True)
     End Sub
 
@@ -144,6 +146,9 @@ Public Class EditorTests
         Dim p = Path.Combine(Ordner, "flug_en.properties")
         Assert.Equal(Beispiel, File.ReadAllText(p))
         Assert.Equal("flug_en", e.Text)
+        ' The name was asked in My.Application.WorkDirectory: My Documents, as no IL-2 is installed here.
+        Dim dialog As SaveFileDialog = GetType(frm_editor).GetField("Speichern", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(e)
+        Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), dialog.InitialDirectory)
 
         ' Saved again from the opened file under another language, it opens the same.
         Dim wieder = Geoeffnet(p)
@@ -152,6 +157,11 @@ Public Class EditorTests
         Dim p2 = Path.Combine(Ordner, "flug_de.properties")
         Assert.StartsWith("Name Flug \u00FCber K\u00F6ln" & vbCrLf & "Short ", File.ReadAllText(p2))
         Assert.Equal(Erwartet, Inhalt(Geoeffnet(p2)))
+
+        ' A letter beyond the escaped ones is written in the system code page and read back the same.
+        wieder.txt_mission_titel.Text = "Café"
+        wieder.mnu_speichern.PerformClick()
+        Assert.Equal("Café", Inhalt(Geoeffnet(p2))(0))
     End Sub
 
     <Fact>
@@ -182,6 +192,21 @@ Public Class EditorTests
         Assert.Equal(KartenDatei("opt_hsfx_zapo"), frm_mission.misDat.Replace("\", "/"))
         Assert.True(File.Exists(Path.Combine(Ordner, "b.mis")))
         Assert.Equal("b_de", e.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SpeichernUnter_NachDemOeffnen_SpeichernSchreibtDanachDieNeueDatei()
+        Dim alt = Datei("alt.properties")
+        Dim e = Geoeffnet(alt)
+        Using w As New Dialogwaechter(Dialogwaechter.Datei(Path.Combine(Ordner, "neu.properties")),
+                                      Sub(f) f.BeginInvoke(New Action(AddressOf DirectCast(f, frm_mission).cmd_cancel.PerformClick)),
+                                      Dialogwaechter.Ergebnis(DialogResult.OK))
+            e.mnu_speichern_unter.PerformClick()
+        End Using
+        e.txt_mission_titel.Text = "Neu"
+        e.mnu_speichern.PerformClick()
+        Assert.Equal("Neu", Inhalt(Geoeffnet(Path.Combine(Ordner, "neu.properties")))(0))
+        Assert.Equal(Beispiel, File.ReadAllText(alt))
     End Sub
 
     <Fact>

@@ -133,6 +133,36 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
+    Public Sub Download_AbgebrochenOderFehlgeschlagen_MeldetKeinenErfolg()
+        File.Delete(Ini)
+        Dim dlg As New CalleFen.mldg_update
+        dlg.Show()
+        ' Cancelling the folder question stores no folder and starts no download.
+        Using w As New Dialogwaechter(Dialogwaechter.Ergebnis(DialogResult.Cancel))
+            dlg.btn_ok.PerformClick()
+            Assert.Single(w.Gesehen)
+        End Using
+        Assert.False(File.Exists(Ini))
+        Assert.False(dlg.DL_Progress.Visible)
+
+        ' A file missing on the server is reported as an error, and the dialog stays open.
+        Dim ziel = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "update_" & Guid.NewGuid().ToString("N"))).FullName
+        File.WriteAllText(Ini, "[Directories]" & vbCrLf & "Update-Path=" & ziel & vbCrLf)
+        CalleFen.My.Settings.update_file = Starten() & "fehlt.msi"
+        Try
+            Using w As New Dialogwaechter(Dialogwaechter.Ergebnis(DialogResult.OK))
+                dlg.btn_ok.PerformClick()
+                Assert.True(Warten(Function() w.Gesehen.Count > 0, 20), "Zeit abgelaufen")
+                Assert.StartsWith("F E H L E R !: Es ist ein Fehler aufgetreten:", w.Gesehen.Single())
+            End Using
+            Assert.False(dlg.IsDisposed)
+        Finally
+            dlg.Close()
+            Directory.Delete(ziel, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Hilfe_OeffnetCalleFenChmAusDemProgrammordner()
         Dim datei = Path.Combine(Ordner, "CalleFen.chm")
         Assert.Equal("ITSF", Text.Encoding.ASCII.GetString(File.ReadAllBytes(datei), 0, 4))
