@@ -69,7 +69,7 @@ Public Class mldg_update
         DirectCast(sender, WebClient).Dispose()
         ' A failed download is reported as an error, and the dialog stays open.
         If e.Error IsNot Nothing Then
-            MsgBox("Es ist ein Fehler aufgetreten:" + vbNewLine + e.Error.ToString(), vbCritical, "F E H L E R !")
+            MsgBox("Es ist ein Fehler aufgetreten:" + vbNewLine + e.Error.Message, vbCritical, "F E H L E R !")
             Exit Sub
         End If
         ' Hier nun die Info ausgeben, dass Downloa erfolgreich war und das Update installiert werden kann.
