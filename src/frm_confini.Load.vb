@@ -126,9 +126,9 @@ Partial Public Class frm_confini
         End If
 
         ' mit datenverarbeitung
-1:
+lbl_il2:
         ' Parsing works as a jump table. There is one While loop per section, each under its own
-        ' odd label from 1 to 49, in the same order as the header strings above. A loop appends
+        ' label, in the same order as the header strings above. A loop appends
         ' lines to its container until it meets another header, then jumps to that header's label;
         ' the header line itself is never stored. When end of file is reached in any loop, control
         ' falls through all later loops. Each of them sees Peek = -1 at once and reads nothing, so
@@ -147,53 +147,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     ' Lines before any header and the lines of the [il2] block land here. Each
                     ' line is put after an Absatz, so a filled container starts with Absatz rather
@@ -212,7 +212,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-3:
+lbl_window:
         ' [window] section, filled into container_window. There is no case for its own header, so
         ' a second "[window]" met while inside this section is kept as a text line. When a later
         ' "[window]" is met in another section, the jump back appends after what was collected
@@ -225,53 +225,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_window = container_window & Absatz & Conf_zwitxt
 
@@ -280,7 +280,7 @@ Partial Public Class frm_confini
 
         End While
 
-5:
+lbl_glprovider:
         ' [GLPROVIDER] section, filled into container_glprovider until any other header appears.
         While km.Peek > -1
             'Container leeren
@@ -289,53 +289,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_glprovider = container_glprovider & Absatz & Conf_zwitxt
 
@@ -343,7 +343,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-7:
+lbl_glproviders:
         ' [GLPROVIDERS] section, filled into container_glproviders.
         While km.Peek > -1
             'Container leeren
@@ -352,53 +352,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_glproviders = container_glproviders & Absatz & Conf_zwitxt
 
@@ -407,7 +407,7 @@ Partial Public Class frm_confini
 
         End While
 
-9:
+lbl_net:
         ' [NET] section. Its container is container_net and its box txt_conf_net, so the names do
         ' not follow the header text.
         While km.Peek > -1
@@ -417,53 +417,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_net = container_net & Absatz & Conf_zwitxt
 
@@ -471,7 +471,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-11:
+lbl_maxlag:
         ' [MaxLag] section, filled into container_maxlag.
         While km.Peek > -1
             'Container leeren
@@ -480,53 +480,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_maxlag = container_maxlag & Absatz & Conf_zwitxt
 
@@ -534,7 +534,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-13:
+lbl_chat:
         ' [chat] section, filled into container_chat.
         While km.Peek > -1
             'Container leeren
@@ -543,53 +543,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_chat = container_chat & Absatz & Conf_zwitxt
 
@@ -597,7 +597,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-15:
+lbl_game:
         ' [game] section. A "[HotKey game]" line is a different header and jumps to its own loop.
         While km.Peek > -1
             'Container leeren
@@ -606,53 +606,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_game = container_game & Absatz & Conf_zwitxt
 
@@ -660,7 +660,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-17:
+lbl_hotkeygame:
         ' [HotKey game] section, filled into container_hotkeygame.
         While km.Peek > -1
             'Container leeren
@@ -669,53 +669,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_hotkeygame = container_hotkeygame & Absatz & Conf_zwitxt
 
@@ -723,7 +723,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-19:
+lbl_hotkeygui:
         ' [HotKey gui] section, filled into container_hotkeygui.
         While km.Peek > -1
             'Container leeren
@@ -732,53 +732,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_hotkeygui = container_hotkeygui & Absatz & Conf_zwitxt
 
@@ -786,7 +786,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-21:
+lbl_hookviewflyconfig:
         ' [HookViewFly Config] section. Its container is container_hookviewflyconfig, but it is
         ' shown in txt_hookviewfly.
         While km.Peek > -1
@@ -797,53 +797,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_hookviewflyconfig = container_hookviewflyconfig & Absatz & Conf_zwitxt
 
@@ -851,7 +851,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-23:
+lbl_hookview:
         ' [HookView] section. "[HookView Config]" is a separate header and jumps to the next loop.
         While km.Peek > -1
             'Container leeren
@@ -861,53 +861,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_hookview = container_hookview & Absatz & Conf_zwitxt
 
@@ -915,7 +915,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-25:
+lbl_hookviewconfig:
         ' [HookView Config] section, filled into container_hookviewconfig.
         While km.Peek > -1
             'Container leeren
@@ -925,53 +925,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_hookviewconfig = container_hookviewconfig & Absatz & Conf_zwitxt
 
@@ -979,7 +979,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-27:
+lbl_hotkeybuilder:
         ' [HotKey builder] section, filled into container_hotkeybuilder.
         While km.Peek > -1
             'Container leeren
@@ -989,53 +989,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_hotkeybuilder = container_hotkeybuilder & Absatz & Conf_zwitxt
 
@@ -1043,7 +1043,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-29:
+lbl_mousexyz:
         ' [MouseXYZ] section. "[MouseXYZ Config]" is a separate header.
         While km.Peek > -1
             'Container leeren
@@ -1053,53 +1053,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_mousexyz = container_mousexyz & Absatz & Conf_zwitxt
 
@@ -1107,7 +1107,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-31:
+lbl_mousexyzconfig:
         ' [MouseXYZ Config] section, filled into container_mousexyzconfig.
         While km.Peek > -1
             'Container leeren
@@ -1117,53 +1117,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_mousexyzconfig = container_mousexyzconfig & Absatz & Conf_zwitxt
 
@@ -1171,7 +1171,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-33:
+lbl_hotkeyconsole:
         ' [HotKey Console] section. The header spells Console with a capital C, unlike the other
         ' HotKey headers.
         While km.Peek > -1
@@ -1182,53 +1182,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_hotkeyconsole = container_hotkeyconsole & Absatz & Conf_zwitxt
 
@@ -1236,7 +1236,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-35:
+lbl_console:
         ' [Console] section, filled into container_console.
         While km.Peek > -1
             'Container leeren
@@ -1246,53 +1246,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_console = container_console & Absatz & Conf_zwitxt
 
@@ -1300,7 +1300,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-37:
+lbl_sound:
         ' [sound] section, filled into container_sound.
         While km.Peek > -1
             'Container leeren
@@ -1310,53 +1310,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_sound = container_sound & Absatz & Conf_zwitxt
 
@@ -1364,7 +1364,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-39:
+lbl_rts:
         ' [rts] section. [rts_mouse] and [rts_joystick] are separate headers and jump on.
         While km.Peek > -1
             'Container leeren
@@ -1374,53 +1374,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_rts = container_rts & Absatz & Conf_zwitxt
 
@@ -1428,7 +1428,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-41:
+lbl_rtsmouse:
         ' [rts_mouse] section, filled into container_rtsmouse.
         While km.Peek > -1
             'Container leeren
@@ -1438,53 +1438,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_rtsmouse = container_rtsmouse & Absatz & Conf_zwitxt
 
@@ -1492,7 +1492,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-43:
+lbl_rtsjoystick:
         ' [rts_joystick] section, filled into container_rtsjoystick.
         While km.Peek > -1
             'Container leeren
@@ -1502,53 +1502,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_rtsjoystick = container_rtsjoystick & Absatz & Conf_zwitxt
 
@@ -1556,7 +1556,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-45:
+lbl_renderdirectx:
         ' [Render_DirectX] section, filled into container_renderdirectx.
         While km.Peek > -1
             'Container leeren
@@ -1566,53 +1566,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_renderdirectx = container_renderdirectx & Absatz & Conf_zwitxt
 
@@ -1620,7 +1620,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-47:
+lbl_renderopengl:
         ' [Render_OpenGL] section, filled into container_renderopengl.
         While km.Peek > -1
             'Container leeren
@@ -1630,53 +1630,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = dgen
-                    GoTo 49
+                    GoTo lbl_dgen
                 Case Else
                     container_renderopengl = container_renderopengl & Absatz & Conf_zwitxt
 
@@ -1684,7 +1684,7 @@ Partial Public Class frm_confini
             End Select
 
         End While
-49:
+lbl_dgen:
         ' [DGen] section and the last loop. At end of file it leads straight to the text box
         ' assignments.
         While km.Peek > -1
@@ -1695,53 +1695,53 @@ Partial Public Class frm_confini
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
-                    GoTo 1
+                    GoTo lbl_il2
                 Case Is = window
-                    GoTo 3
+                    GoTo lbl_window
                 Case Is = glprovider
-                    GoTo 5
+                    GoTo lbl_glprovider
                 Case Is = glproviders
-                    GoTo 7
+                    GoTo lbl_glproviders
                 Case Is = conf_net
-                    GoTo 9
+                    GoTo lbl_net
                 Case Is = maxlag
-                    GoTo 11
+                    GoTo lbl_maxlag
                 Case Is = chat
-                    GoTo 13
+                    GoTo lbl_chat
                 Case Is = game
-                    GoTo 15
+                    GoTo lbl_game
                 Case Is = hotkeygame
-                    GoTo 17
+                    GoTo lbl_hotkeygame
                 Case Is = hotkeygui
-                    GoTo 19
+                    GoTo lbl_hotkeygui
                 Case Is = hookviewflyconfig
-                    GoTo 21
+                    GoTo lbl_hookviewflyconfig
                 Case Is = hookview
-                    GoTo 23
+                    GoTo lbl_hookview
                 Case Is = hookviewconfig
-                    GoTo 25
+                    GoTo lbl_hookviewconfig
                 Case Is = hotkeybuilder
-                    GoTo 27
+                    GoTo lbl_hotkeybuilder
                 Case Is = mousexyz
-                    GoTo 29
+                    GoTo lbl_mousexyz
                 Case Is = mousexyzconfig
-                    GoTo 31
+                    GoTo lbl_mousexyzconfig
                 Case Is = hotkeyconsole
-                    GoTo 33
+                    GoTo lbl_hotkeyconsole
                 Case Is = console
-                    GoTo 35
+                    GoTo lbl_console
                 Case Is = sound
-                    GoTo 37
+                    GoTo lbl_sound
                 Case Is = rts
-                    GoTo 39
+                    GoTo lbl_rts
                 Case Is = rtsmouse
-                    GoTo 41
+                    GoTo lbl_rtsmouse
                 Case Is = rtsjoystick
-                    GoTo 43
+                    GoTo lbl_rtsjoystick
                 Case Is = renderdirectx
-                    GoTo 45
+                    GoTo lbl_renderdirectx
                 Case Is = renderopengl
-                    GoTo 47
+                    GoTo lbl_renderopengl
                 Case Else
                     container_dgen = container_dgen & Absatz & Conf_zwitxt
 
