@@ -6,7 +6,7 @@ Partial Public Class frm_mission
     ''' <summary>
     ''' Closing this way never creates a mission map, so the user is told before the form closes.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_cancel.Click
+    Private Sub cmd_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_cancel.Click
 
         Dim msg As String
 
