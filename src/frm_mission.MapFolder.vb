@@ -6,6 +6,6 @@ Partial Public Class frm_mission
     ''' it, so the editor's save as sets it back to the program folder before each showing of the
     ''' picker. The folder has no trailing separator, so a file name must be joined with one.
     ''' </summary>
-    Public Shared misDatPfad As String = Application.StartupPath.ToString
+    Public Shared misDatPfad As String = Application.StartupPath
 
 End Class
