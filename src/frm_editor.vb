@@ -358,8 +358,7 @@ army_blue:
 
     ''' <summary>
     ''' The box offers only Yes and No, and e.Cancel is never set, so the window always closes; Yes
-    ''' saves first. 6 is the MsgBoxResult value of Yes. A path string is passed as sender, which
-    ''' the save handlers do not read.
+    ''' saves first. A path string is passed as sender, which the save handlers do not read.
     ''' </summary>
     Protected Overrides Sub OnClosing(ByVal e As System.ComponentModel.CancelEventArgs)
         MyBase.OnClosing(e)
@@ -376,7 +375,7 @@ army_blue:
             Else
                 temp_prop = temp_prop_s
             End If
-            If Antwort = 6 Then
+            If Antwort = MsgBoxResult.Yes Then
                 If temp_prop <> "" Then
                     Call mnu_speichern_Click(temp_prop, e)
                     frm_mdiCalleFen.mnu_linie_2.Visible = False
