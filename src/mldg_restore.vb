@@ -85,12 +85,10 @@ Public Class mldg_restore
             Path = BackupPath & "\Single"
             RestorePath = SinglePath
         End If
-        Dim Pfad0 As String = Path
-        Dim Pfad1 As String = RestorePath
 
 
         Me.Cursor = Cursors.WaitCursor
-        CopyFolderRestore(Pfad0, Pfad1, True)
+        CopyFolderRestore(Path, RestorePath, True)
         Me.Cursor = Cur
         If Err.Number <> 0 Then
             MsgBox("Es ist ein Fehler aufgetreten:" & vbNewLine & Err.Description, vbCritical, "F E H L E R !")
