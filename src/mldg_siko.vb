@@ -18,7 +18,7 @@ Public Class mldg_siko
         Dim files() As String = System.IO.Directory.GetFiles(Path)
         Dim folders() As String = System.IO.Directory.GetDirectories(Path)
         Dim FileCount As Long
-        Dim CountFiles As Long
+        Dim CountFolders As Long
         For FileCount = 0 To files.Length - 1
             If OverWrite Then
                 ' The file name is taken with Path.GetFileName, e.g. "C:\M\a.mis" gives "a.mis".
@@ -37,12 +37,12 @@ Public Class mldg_siko
             If Not String.Equals(folders(FolderCount).Replace("/", "\"), Ziel, StringComparison.OrdinalIgnoreCase) Then '1. verhindern, dass unterverzeichnis des neuen pfades ebenfalls in die rekursion gerät und somit ebenfalls kopiert wird 
                 CopyFolderSiko(folders(FolderCount), NewPath & "\" & System.IO.Path.GetFileName(folders(FolderCount)), True)
             End If
-            CountFiles = CountFiles + 1
-            ' Each recursive call has its own CountFiles starting at 0. The bar therefore shows
+            CountFolders = CountFolders + 1
+            ' Each recursive call has its own CountFolders starting at 0. The bar therefore shows
             ' the subfolder index of the current level; Maximum is set to this level's count
             ' first, as a nested call has set it to its own.
             ProgressBar1.Maximum = folders.Length
-            ProgressBar1.Value = CInt(CountFiles)
+            ProgressBar1.Value = CInt(CountFolders)
         Next
 
     End Sub
