@@ -25,8 +25,8 @@ Partial Public Class frm_confini
         lbl_copy.Text = lbl_copy.Text.Replace("(c)", "©") 'ersetzt (c) mit ©
         ' Both are assigned only in the branch that has a path. On the other branch they stay
         ' Nothing, which is why that branch has to leave the method.
-        Dim fso As FileStream
-        Dim km As StreamReader
+        Dim FS As FileStream
+        Dim SR As StreamReader
         'Zeilen Parameter
         il2 = "[il2]"
         window = "[window]"
@@ -110,17 +110,17 @@ Partial Public Class frm_confini
         If conPfad <> "" Then
             ' FileMode.Open throws when no file exists at conPfad; nothing is created here.
             ' FileAccess.Read also allows a file that is marked read-only.
-            fso = New FileStream(conPfad, FileMode.Open, FileAccess.Read)
+            FS = New FileStream(conPfad, FileMode.Open, FileAccess.Read)
             ' Encoding.Default is the system ANSI code page. Non-ASCII characters such as umlauts
             ' only come through as written if the file is stored in that code page.
-            km = New StreamReader(fso, System.Text.Encoding.Default)
+            SR = New StreamReader(FS, System.Text.Encoding.Default)
         Else
             ' Show is not modal, so the notice stays open while the load handler below runs
             ' straight after it.
             frm_confini_msg.Show()
             ' Called with Nothing as sender, so that handler must not depend on its sender.
             btn_confini_load_Click(Nothing, New System.EventArgs)
-            ' Required: km and fso are still Nothing on this path, and the first Peek below would
+            ' Required: SR and FS are still Nothing on this path, and the first Peek below would
             ' throw a NullReferenceException.
             Exit Sub
         End If
@@ -136,14 +136,14 @@ lbl_il2:
         ' therefore run on that fall-through path too. Example: the lines "a=1", "[window]",
         ' "w=2", "[il2]", "b=3" give container_il2 = Absatz & "a=1" & Absatz & "b=3" and
         ' container_window = Absatz & "w=2".
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
             ' ReadLine drops the line break, so the containers rebuild line structure with Absatz.
             ' A blank line comes back as "" and is kept as an empty line of the current section. A
             ' last line without a trailing break is still read, because Peek only reports -1 once
             ' no characters are left.
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = window
@@ -218,10 +218,10 @@ lbl_window:
         ' "[window]" is met in another section, the jump back appends after what was collected
         ' before. A section split over two places in the file thus ends up as one block in file
         ' order. This holds for every section below as well.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
@@ -282,10 +282,10 @@ lbl_window:
 
 lbl_glprovider:
         ' [GLPROVIDER] section, filled into container_glprovider until any other header appears.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
@@ -345,10 +345,10 @@ lbl_glprovider:
         End While
 lbl_glproviders:
         ' [GLPROVIDERS] section, filled into container_glproviders.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
@@ -410,10 +410,10 @@ lbl_glproviders:
 lbl_net:
         ' [NET] section. Its container is container_net and its box txt_conf_net, so the names do
         ' not follow the header text.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
@@ -473,10 +473,10 @@ lbl_net:
         End While
 lbl_maxlag:
         ' [MaxLag] section, filled into container_maxlag.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
@@ -536,10 +536,10 @@ lbl_maxlag:
         End While
 lbl_chat:
         ' [chat] section, filled into container_chat.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
@@ -599,10 +599,10 @@ lbl_chat:
         End While
 lbl_game:
         ' [game] section. A "[HotKey game]" line is a different header and jumps to its own loop.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
@@ -662,10 +662,10 @@ lbl_game:
         End While
 lbl_hotkeygame:
         ' [HotKey game] section, filled into container_hotkeygame.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
@@ -725,10 +725,10 @@ lbl_hotkeygame:
         End While
 lbl_hotkeygui:
         ' [HotKey gui] section, filled into container_hotkeygui.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
                 Case Is = il2
@@ -789,10 +789,10 @@ lbl_hotkeygui:
 lbl_hookviewflyconfig:
         ' [HookViewFly Config] section. Its container is container_hookviewflyconfig, but it is
         ' shown in txt_hookviewfly.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
 
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
@@ -853,10 +853,10 @@ lbl_hookviewflyconfig:
         End While
 lbl_hookview:
         ' [HookView] section. "[HookView Config]" is a separate header and jumps to the next loop.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
 
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
@@ -917,10 +917,10 @@ lbl_hookview:
         End While
 lbl_hookviewconfig:
         ' [HookView Config] section, filled into container_hookviewconfig.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
 
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
@@ -981,10 +981,10 @@ lbl_hookviewconfig:
         End While
 lbl_hotkeybuilder:
         ' [HotKey builder] section, filled into container_hotkeybuilder.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
 
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
@@ -1045,10 +1045,10 @@ lbl_hotkeybuilder:
         End While
 lbl_mousexyz:
         ' [MouseXYZ] section. "[MouseXYZ Config]" is a separate header.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
 
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
@@ -1109,10 +1109,10 @@ lbl_mousexyz:
         End While
 lbl_mousexyzconfig:
         ' [MouseXYZ Config] section, filled into container_mousexyzconfig.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
 
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
@@ -1174,10 +1174,10 @@ lbl_mousexyzconfig:
 lbl_hotkeyconsole:
         ' [HotKey Console] section. The header spells Console with a capital C, unlike the other
         ' HotKey headers.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
 
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
@@ -1238,10 +1238,10 @@ lbl_hotkeyconsole:
         End While
 lbl_console:
         ' [Console] section, filled into container_console.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
 
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
@@ -1302,10 +1302,10 @@ lbl_console:
         End While
 lbl_sound:
         ' [sound] section, filled into container_sound.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
 
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
@@ -1366,10 +1366,10 @@ lbl_sound:
         End While
 lbl_rts:
         ' [rts] section. [rts_mouse] and [rts_joystick] are separate headers and jump on.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
 
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
@@ -1430,10 +1430,10 @@ lbl_rts:
         End While
 lbl_rtsmouse:
         ' [rts_mouse] section, filled into container_rtsmouse.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
 
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
@@ -1494,10 +1494,10 @@ lbl_rtsmouse:
         End While
 lbl_rtsjoystick:
         ' [rts_joystick] section, filled into container_rtsjoystick.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
 
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
@@ -1558,10 +1558,10 @@ lbl_rtsjoystick:
         End While
 lbl_renderdirectx:
         ' [Render_DirectX] section, filled into container_renderdirectx.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
 
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
@@ -1622,10 +1622,10 @@ lbl_renderdirectx:
         End While
 lbl_renderopengl:
         ' [Render_OpenGL] section, filled into container_renderopengl.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
 
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
@@ -1687,10 +1687,10 @@ lbl_renderopengl:
 lbl_dgen:
         ' [DGen] section and the last loop. At end of file it leads straight to the text box
         ' assignments.
-        While km.Peek > -1
+        While SR.Peek > -1
             'Container leeren
             Conf_zwitxt = ""
-            Conf_zwitxt = km.ReadLine
+            Conf_zwitxt = SR.ReadLine
 
             'alle möglichen konstellationen abfragen
             Select Case Conf_zwitxt
@@ -1777,10 +1777,10 @@ lbl_dgen:
         txt_sound.Text = container_sound
         txt_window.Text = container_window
 
-        ' Closing the reader also closes fso. The later Close on the already closed FileStream has
+        ' Closing the reader also closes FS. The later Close on the already closed FileStream has
         ' no further effect.
-        km.Close()
-        fso.Close()
+        SR.Close()
+        FS.Close()
 
     End Sub
 
